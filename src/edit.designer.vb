@@ -1,0 +1,4 @@
+Partial Class edit
+    Inherits System.Windows.Forms.Form
+
+End Class
