@@ -13,6 +13,7 @@ Partial Public Class Form1
         ToolStrip3.Visible = True
         genericImage = ImageList1.Images(1)
         Register()
+        RegEdit()
         txtToday.Text = Today
         txtTime.Text = TimeOfDay
         DateTimePicker3.Value = txtToday.Text
@@ -137,7 +138,7 @@ Partial Public Class Form1
         OpenConnection()
 
         Try
-            For Each drTreeRow As DataRow In StoreDB.GetTreePeople.Rows
+            For Each drTreeRow As DataRow In Program.StoreDB.GetTreePeople.Rows
                 tnPeople = treeDB.Nodes.Add(drTreeRow.Item("Lastname").ToString)
                 ' The whole row is kept on the node so later code can reach any of its columns.
                 tnPeople.Tag = drTreeRow
@@ -291,11 +292,11 @@ Partial Public Class Form1
     Public Sub GetContacts()
         cmbSend.DisplayMember = "Email"
         cmbSend.ValueMember = "ID"
-        cmbSend.DataSource = StoreDB.GetEmail
+        cmbSend.DataSource = Program.StoreDB.GetEmail
 
         cmbBrowser.ComboBox.DisplayMember = "Email"
         cmbBrowser.ComboBox.ValueMember = "ID"
-        cmbBrowser.ComboBox.DataSource = StoreDB.GetEmail
+        cmbBrowser.ComboBox.DataSource = Program.StoreDB.GetEmail
 
     End Sub
     Public Sub CheckFileSize()

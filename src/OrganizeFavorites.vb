@@ -35,7 +35,10 @@ Public Class OrganizeFavorites
             Exit Sub
         End If
 
-        For Each strFile As String In Directory.GetFileSystemEntries(folder, "*.url")
+        Dim strFiles As String() = Directory.GetFileSystemEntries(folder, "*.url")
+        ' Sorted by name, as the folder's own listing order differs between systems.
+        Array.Sort(strFiles, StringComparer.OrdinalIgnoreCase)
+        For Each strFile As String In strFiles
             favorite = New WebFavorite
             Try
                 favorite.Load(strFile)

@@ -1,4 +1,4 @@
-Public Class edit
+Partial Public Class edit
 
     Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
         'update record

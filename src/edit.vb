@@ -1,5 +1,5 @@
 Imports System.IO
-Public Class edit
+Partial Public Class edit
 
 #Region "TodoList"
 #Region "Variables"
@@ -36,7 +36,7 @@ Public Class edit
 
 #Region "Profiles"
 
-    Private Sub TNewProfile_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs)
+    Private Sub TNewProfile_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles TNewProfile.ButtonClick
         Dim strInput As String
 
         'get the profile name
@@ -53,7 +53,7 @@ Public Class edit
         End If
     End Sub
 
-    Private Sub TDeleteProfile_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs)
+    Private Sub TDeleteProfile_ButtonClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles TDeleteProfile.ButtonClick
         Dim result As DialogResult
 
         result = MessageBox.Show("Delete Profile '" & gstrProfile & "'?", "Confirm Delete", MessageBoxButtons.OKCancel, MessageBoxIcon.Question)

@@ -1,0 +1,123 @@
+Imports System.Data.OleDb
+Imports System.IO
+
+''' <summary>
+''' The contact card. The fields are bound to SelectListPeopleBindingSource, so whatever table is
+''' put in its DataSource is shown, one contact at a time, and BindingNavigator1 moves through it.
+''' </summary>
+Public Class People
+
+    ''' <summary>
+    ''' Every contact (the SelectAllPeople query), navigable with BindingNavigator1.
+    ''' </summary>
+    Public Sub LoadData()
+        Try
+            SelectListPeopleBindingSource.DataSource = Program.StoreDB.GetMessages
+        Catch ex As OleDbException
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
+        BindingNavigator1.Enabled = True
+        picLogo.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' The contact whose ID the caller put in txtIDD (the ID query).
+    ''' </summary>
+    Public Sub Databindid()
+        Program.StoreDB.PCName = txtIDD.Text
+        Try
+            SelectListPeopleBindingSource.DataSource = Program.StoreDB.GetSelectID
+        Catch ex As OleDbException
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
+        BindingNavigator1.Enabled = True
+        picLogo.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' The contact of the e-mail address chosen in Form1's cmbBrowser (the EmailX query).
+    ''' </summary>
+    Public Sub dATABINDf()
+        Program.StoreDB.PCName = Form1.cmbBrowser.Text
+        Try
+            SelectListPeopleBindingSource.DataSource = Program.StoreDB.GetEmailx
+        Catch ex As OleDbException
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
+        BindingNavigator1.Enabled = True
+        picLogo.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' An empty card for a new contact. The binding source gets an empty list, so nothing typed
+    ''' here is written into a loaded contact, and txtID stays empty to mark the card as new.
+    ''' </summary>
+    Public Sub ClearFields()
+        SelectListPeopleBindingSource.DataSource = GetType(SelectListPeople)
+        txtID.Text = ""
+        txtFirst.Text = ""
+        txtLast.Text = ""
+        txtEmail.Text = ""
+        txtMobile.Text = ""
+        txtWork.Text = ""
+        txtHome.Text = ""
+        txtAddress.Text = ""
+        txtCity.Text = ""
+        cmbState.Text = ""
+        txtZip.Text = ""
+        txtNotes.Text = ""
+        SetPicture(Nothing)
+        BindingNavigator1.Enabled = False
+    End Sub
+
+    Private Sub SelectListPeopleBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectListPeopleBindingSource.CurrentChanged
+        ShowPicture()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the picture stored in the Images table for the current contact's e-mail, or none.
+    ''' </summary>
+    Private Sub ShowPicture()
+        Dim email As String = ""
+        Dim row As DataRowView = TryCast(SelectListPeopleBindingSource.Current, DataRowView)
+        If row IsNot Nothing AndAlso row.DataView.Table.Columns.Contains(StoreDB.PeopleField.Email) Then
+            If Not IsDBNull(row(StoreDB.PeopleField.Email)) Then email = CStr(row(StoreDB.PeopleField.Email))
+        End If
+        If email = "" Then
+            SetPicture(Nothing)
+            Exit Sub
+        End If
+
+        Program.StoreDB.PCName = email
+        ' GetEmailImage returns Nothing when the query fails.
+        Dim images As DataTable = Program.StoreDB.GetEmailImage
+        Dim picture As Image = Nothing
+        If images IsNot Nothing AndAlso images.Rows.Count > 0 AndAlso images.Columns.Contains(StoreDB.ImageField.Image) Then
+            Dim bytes As Byte() = TryCast(images.Rows(0)(StoreDB.ImageField.Image), Byte())
+            If bytes IsNot Nothing AndAlso bytes.Length > 0 Then
+                Try
+                    ' A copy is kept, so the stream can be closed.
+                    Using ms As New MemoryStream(bytes)
+                        Using img As Image = Image.FromStream(ms)
+                            picture = New Bitmap(img)
+                        End Using
+                    End Using
+                Catch ex As ArgumentException
+                    ' The bytes are not an image.
+                    picture = Nothing
+                End Try
+            End If
+        End If
+        SetPicture(picture)
+    End Sub
+
+    Private Sub SetPicture(ByVal picture As Image)
+        Dim old As Image = picLogo.Image
+        picLogo.Image = picture
+        If old IsNot Nothing Then old.Dispose()
+    End Sub
+
+End Class
