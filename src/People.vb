@@ -12,7 +12,7 @@ Public Class People
     ''' </summary>
     Public Sub LoadData()
         Try
-            SelectListPeopleBindingSource.DataSource = Program.StoreDB.GetMessages
+            ShowList(Program.StoreDB.GetMessages)
         Catch ex As OleDbException
             MessageBox.Show(ex.Message)
             Exit Sub
@@ -27,7 +27,7 @@ Public Class People
     Public Sub Databindid()
         Program.StoreDB.PCName = txtIDD.Text
         Try
-            SelectListPeopleBindingSource.DataSource = Program.StoreDB.GetSelectID
+            ShowList(Program.StoreDB.GetSelectID)
         Catch ex As OleDbException
             MessageBox.Show(ex.Message)
             Exit Sub
@@ -42,7 +42,7 @@ Public Class People
     Public Sub dATABINDf()
         Program.StoreDB.PCName = Form1.cmbBrowser.Text
         Try
-            SelectListPeopleBindingSource.DataSource = Program.StoreDB.GetEmailx
+            ShowList(Program.StoreDB.GetEmailx)
         Catch ex As OleDbException
             MessageBox.Show(ex.Message)
             Exit Sub
@@ -56,21 +56,33 @@ Public Class People
     ''' here is written into a loaded contact, and txtID stays empty to mark the card as new.
     ''' </summary>
     Public Sub ClearFields()
-        SelectListPeopleBindingSource.DataSource = GetType(SelectListPeople)
-        txtID.Text = ""
-        txtFirst.Text = ""
-        txtLast.Text = ""
-        txtEmail.Text = ""
-        txtMobile.Text = ""
-        txtWork.Text = ""
-        txtHome.Text = ""
-        txtAddress.Text = ""
-        txtCity.Text = ""
-        cmbState.Text = ""
-        txtZip.Text = ""
-        txtNotes.Text = ""
-        SetPicture(Nothing)
+        ShowList(GetType(SelectListPeople))
         BindingNavigator1.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Puts a list of contacts behind the fields. Mono's CurrencyManager keeps the old position while
+    ''' it rebinds and fails when the new list is shorter, so the first row is made current before.
+    ''' </summary>
+    Private Sub ShowList(ByVal list As Object)
+        If SelectListPeopleBindingSource.Count > 0 Then SelectListPeopleBindingSource.Position = 0
+        SelectListPeopleBindingSource.DataSource = list
+        ' An empty list pushes nothing into the fields, so the last contact's values are cleared here.
+        If SelectListPeopleBindingSource.Count = 0 Then
+            txtID.Text = ""
+            txtFirst.Text = ""
+            txtLast.Text = ""
+            txtEmail.Text = ""
+            txtMobile.Text = ""
+            txtWork.Text = ""
+            txtHome.Text = ""
+            txtAddress.Text = ""
+            txtCity.Text = ""
+            cmbState.Text = ""
+            txtZip.Text = ""
+            txtNotes.Text = ""
+            SetPicture(Nothing)
+        End If
     End Sub
 
     Private Sub SelectListPeopleBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectListPeopleBindingSource.CurrentChanged

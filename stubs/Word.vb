@@ -319,19 +319,25 @@ Namespace Global.Microsoft.Office.Interop.Word
             info.RedirectStandardOutput = True
             info.StandardOutputEncoding = New UTF8Encoding(False)
             info.CreateNoWindow = True
+            ' "^" makes hunspell read the rest of a line as text, never as a command.
+            Dim input As New StringBuilder
+            For Each line As String In lines
+                For Each part As String In Split(If(line, "").Replace(vbCrLf, vbLf).Replace(vbCr, vbLf), vbLf)
+                    input.Append("^").Append(part).Append(vbLf)
+                Next
+            Next
             Dim output As String
             Using proc As Process = Process.Start(info)
-                Dim reading = proc.StandardOutput.ReadToEndAsync()
-                Using input As New StreamWriter(proc.StandardInput.BaseStream, New UTF8Encoding(False))
-                    input.NewLine = vbLf
-                    For Each line As String In lines
-                        ' "^" makes hunspell read the rest of the line as text, never as a command.
-                        For Each part As String In Split(If(line, "").Replace(vbCrLf, vbLf).Replace(vbCr, vbLf), vbLf)
-                            input.WriteLine("^" & part)
-                        Next
-                    Next
-                End Using
-                output = reading.Result
+                ' Written from another thread, so neither pipe can fill up while the other waits.
+                Dim writer As New Threading.Thread(Sub()
+                                                        Using stream As Stream = proc.StandardInput.BaseStream
+                                                            Dim bytes() As Byte = New UTF8Encoding(False).GetBytes(input.ToString())
+                                                            stream.Write(bytes, 0, bytes.Length)
+                                                        End Using
+                                                    End Sub)
+                writer.Start()
+                output = proc.StandardOutput.ReadToEnd()
+                writer.Join()
                 proc.WaitForExit()
             End Using
 

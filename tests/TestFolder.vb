@@ -54,3 +54,50 @@ Public MustInherit Class TestFolder
         End Try
     End Sub
 End Class
+
+''' <summary>
+''' A test of the program's forms through their default instances, as the forms reach each other.
+''' Afterwards every form is disposed, so the next test starts with new ones.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Inherits TestFolder
+
+    Protected Shared ReadOnly Property Main As Form1
+        Get
+            Return Global.OrganizerX.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    ''' <summary>Runs an action, answering each message box it shows; returns their texts.</summary>
+    Protected Shared Function Answer(ByVal action As Action, Optional ByVal result As DialogResult = DialogResult.OK) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If f.GetType().Name = "MessageBoxForm" Then
+                                            texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                            f.DialogResult = result
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Dispose()
+        End Try
+        Return texts
+    End Function
+
+    ''' <summary>Raises a list view's ColumnClick as a click on that header does.</summary>
+    Protected Shared Sub ClickColumn(ByVal list As ListView, ByVal column As Integer)
+        GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {New ColumnClickEventArgs(column)})
+    End Sub
+
+    Public Overrides Sub Dispose()
+        For Each p In Global.OrganizerX.My.MyProject.Forms.GetType().GetProperties()
+            If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(Global.OrganizerX.My.MyProject.Forms, Nothing)
+        Next
+        MyBase.Dispose()
+    End Sub
+End Class

@@ -1,0 +1,39 @@
+''' <summary>The main window as the program starts it, its list views' sorting, and edit's to-do list.</summary>
+Public Class StartTests
+    Inherits ProgramTest
+
+    <Fact>
+    Public Sub MainWindowListsTodaysMessagesAndTheContactsTree()
+        Run("AddMessage", CStr(Today), "Dentist", "Call at nine", "9:00 AM", "Low")
+        Run("AddMessage", CStr(Today.AddDays(-1)), "Old", "Yesterday's", "9:00 AM", "Low")
+        AddContact("Ann", "Lee", "ann@example.com")
+        Main.Show()
+        Assert.Equal({"Dentist"}, Main.LVToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
+        Assert.Contains("Lee", Main.treeDB.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+        Assert.Equal("ann@example.com", Main.cmbSend.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SecondClickOnAColumnHeaderReversesTheOrder()
+        For Each subject As String In {"Beta", "Alpha", "Gamma"}
+            Run("AddMessage", CStr(Today), subject, "text", "9:00 AM", "Low")
+        Next
+        Main.Show()
+        Dim subjects = Function() Main.LVToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text).ToArray()
+        ClickColumn(Main.LVToday, 4)
+        Assert.Equal({"Alpha", "Beta", "Gamma"}, subjects())
+        ClickColumn(Main.LVToday, 4)
+        Assert.Equal({"Gamma", "Beta", "Alpha"}, subjects())
+        Assert.StartsWith("< ", Main.LVToday.Columns(4).Text)
+    End Sub
+
+    <Fact>
+    Public Sub EditListsTheItemsOfItsProfile()
+        Directory.CreateDirectory(Path.Combine(Folder, "Profiles"))
+        File.WriteAllLines(Path.Combine(Folder, "Profiles", "Work.xml"), {"1,Buy milk,1,a", "2,Call Bob,1,b"})
+        TodoProfiles.AppPath = Folder & Path.DirectorySeparatorChar
+        TodoProfiles.gstrProfile = "Work"
+        Global.OrganizerX.My.MyProject.Forms.edit.Show()
+        Assert.Equal({"Buy milk", "Call Bob"}, Global.OrganizerX.My.MyProject.Forms.edit.plistview.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+    End Sub
+End Class
