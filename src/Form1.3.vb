@@ -28,7 +28,7 @@ Partial Public Class Form1
         End Set
     End Property
 
-    Private Sub LVmessages_ColumnClick(sender As Object, e As ColumnClickEventArgs)
+    Private Sub LVmessages_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles lvMessages.ColumnClick
         Dim clickedCol As ColumnHeader = Me.lvMessages.Columns(e.Column)
 
         Dim sortOrd As SortOrder
@@ -161,13 +161,15 @@ Partial Public Class Form1
             MessageBox.Show(Excep.Message)
         End Try
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' TimeOfDay is a Date, so it is formatted with the current culture's rules when assigned
         ' to Text.
         txtTime.Text = TimeOfDay
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono raises FormClosing again from the Application.Exit below; that second call has nothing left to do.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
         ' Open documents are closed before the application ends, so their host is not left
         ' running.
         CloseWord()

@@ -272,11 +272,11 @@ Partial Public Class Form1
         Reminder.ShowDialog()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Me.WebBrowser1.GoBack()
     End Sub
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
         Me.WebBrowser1.GoForward()
     End Sub
 
@@ -314,7 +314,7 @@ Partial Public Class Form1
         Me.WebBrowser1.Navigate("http://www.hotmail.com")
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         On Error Resume Next
         Me.WebBrowser1.Navigate("http://www.vendor-site.example/IndexX.html")
     End Sub

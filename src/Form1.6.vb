@@ -433,7 +433,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("https://login.yahoo.com/config/login_verify2?.intl=us&.src=ym")
     End Sub
 
-    Private Sub VerizonToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub VerizonToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles VerizonToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Verizon"
         tsCB.Text = "Verizon"
@@ -441,7 +441,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://Verizon.net")
     End Sub
 
-    Private Sub ToolStripButton1_Click_1(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton1_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
         Dim [aS] As String = txtWebS.Text
         ' EscapeDataString keeps spaces and ampersands from breaking the query. For example, "a&b
         ' c" becomes "a%26b%20c".
@@ -463,7 +463,7 @@ Partial Public Class Form1
         WebBrowser1.GoForward()
     End Sub
 
-    Private Sub YahooToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub YahooToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles YahooToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Yahoo Mail"
         tsCB.Text = "Yahoo Mail"
@@ -471,7 +471,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("https://login.yahoo.com/config/login_verify2?.intl=us&.src=ym")
     End Sub
 
-    Private Sub GmailToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub GmailToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles GmailToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Gmail"
         tsCB.Text = "Gmail"
@@ -479,7 +479,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://gmail.com")
     End Sub
 
-    Private Sub HotMailToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub HotMailToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles HotMailToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Hotmail"
         tsCB.Text = "Hotmail"
@@ -490,7 +490,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Replaces the whole clipboard content with the address text.
     ''' </summary>
-    Private Sub tsEmail_Click_1(sender As Object, e As EventArgs)
+    Private Sub tsEmail_Click_1(sender As Object, e As EventArgs) Handles tsEmail.Click
         Dim t = New DataObject()
         t.SetData(txtEmailAddress.Text)
         Clipboard.SetDataObject(t)
@@ -499,21 +499,21 @@ Partial Public Class Form1
     ''' <summary>
     ''' Replaces the whole clipboard content with the password text.
     ''' </summary>
-    Private Sub tsPassword_Click_1(sender As Object, e As EventArgs)
+    Private Sub tsPassword_Click_1(sender As Object, e As EventArgs) Handles tsPassword.Click
         Dim t = New DataObject()
         t.SetData(txtEmailPass.Text)
         Clipboard.SetDataObject(t)
     End Sub
 
-    Private Sub ToolStripButton14_Click_1(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton14_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton14.Click
         IEBar.Show()
     End Sub
 
-    Private Sub GetFavoritesToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub GetFavoritesToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles GetFavoritesToolStripMenuItem.Click
         OrganizeFavorites.Show()
     End Sub
 
-    Private Sub AOLToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub AOLToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles AOLToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "AOL"
         tsCB.Text = "AOL"
@@ -521,7 +521,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://AOL.com")
     End Sub
 
-    Private Sub ComcastToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub ComcastToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles ComcastToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Comcast"
         tsCB.Text = "Comcast"
@@ -529,7 +529,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://Comcast.net")
     End Sub
 
-    Private Sub FaceBookToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub FaceBookToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles FaceBookToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Facebook"
         tsCB.Text = "Facebook"
@@ -537,7 +537,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://Facebook.com")
     End Sub
 
-    Private Sub TwitterToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub TwitterToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles TwitterToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Twitter"
         tsCB.Text = "Twitter"
@@ -545,7 +545,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://Twitter.com")
     End Sub
 
-    Private Sub PlentyOfFishToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PlentyOfFishToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlentyOfFishToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Plenty Of Fish"
         tsCB.Text = "Plenty Of Fish"
@@ -553,7 +553,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://www.pof.com/")
     End Sub
 
-    Private Sub LinkToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub LinkToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles LinkToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "LinkedIn"
         tsCB.Text = "LinkedIn"
@@ -561,7 +561,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://LinkedIn.com")
     End Sub
 
-    Private Sub YouTubeToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub YouTubeToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles YouTubeToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "YouTube"
         tsCB.Text = "YouTube"
@@ -569,7 +569,7 @@ Partial Public Class Form1
         WebBrowser1.Navigate("http://YouTube.com")
     End Sub
 
-    Private Sub PandoraToolStripMenuItem_Click_1(sender As Object, e As EventArgs)
+    Private Sub PandoraToolStripMenuItem_Click_1(sender As Object, e As EventArgs) Handles PandoraToolStripMenuItem.Click
         On Error Resume Next
         cmbSmtp.Text = "Pandora"
         tsCB.Text = "Pandora"
@@ -581,13 +581,13 @@ Partial Public Class Form1
     ''' Clears the People form and hides its logo before showing it, so no earlier record's fields
     ''' appear.
     ''' </summary>
-    Private Sub NewToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub NewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewToolStripMenuItem.Click
         People.ClearFields()
         People.picLogo.Visible = False
         People.Show()
     End Sub
 
-    Private Sub ExportToExcelToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExportToExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportToExcelToolStripMenuItem.Click
         ExcelExport2.Main()
     End Sub
 
@@ -595,14 +595,14 @@ Partial Public Class Form1
     ''' <summary>
     ''' PCName is set before LoadDataFilter runs.
     ''' </summary>
-    Private Sub ToolStripButton5_Click1(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton5_Click1(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
         PCName = cmbBrowser.Text
         LoadDataFilter()
         People.Show()
         People.dATABINDf()
     End Sub
 
-    Private Sub SelectToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectToolStripMenuItem.Click
         ViewDatabase()
     End Sub
 
@@ -610,7 +610,7 @@ Partial Public Class Form1
     ''' column is never assigned, so it is 0 and the first cell of the first selected row is read.
     ''' With no row selected, Item(0) throws.
     ''' </summary>
-    Private Sub Timer6_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer6_Tick(sender As Object, e As EventArgs) Handles Timer6.Tick
         Dim column As Integer
         ' Runs only while People has no ID loaded, meaning "-1" or empty. Both branches disable
         ' the timer, so each enable produces one tick of work.

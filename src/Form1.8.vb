@@ -48,4 +48,35 @@ Partial Public Class Form1
     ''' <summary>The last step of Form1_Load. Nothing in the program says what it is to do.</summary>
     Public Sub GetRounds()
     End Sub
+    Private Sub cmbSmtp_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSmtp.SelectedIndexChanged
+        LoadData()
+    End Sub
+
+    Private Sub ToolStripButton11_Click(sender As Object, e As EventArgs) Handles ToolStripButton11.Click
+        Future.Show()
+    End Sub
+
+    Private Sub CalculatorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CalculatorToolStripMenuItem.Click
+        ShellandWait("calc.exe")
+    End Sub
+
+    Private Sub MSWordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MSWordToolStripMenuItem.Click
+        ShellandWait("winword.exe")
+    End Sub
+
+    Private Sub MSExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MSExcelToolStripMenuItem.Click
+        ShellandWait("excel.exe")
+    End Sub
+
+    Private Sub PowerpointToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PowerpointToolStripMenuItem.Click
+        ShellandWait("powerpnt.exe")
+    End Sub
+
+    Private Sub RemoteDesktopToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoteDesktopToolStripMenuItem.Click
+        ShellandWait("mstsc.exe")
+    End Sub
+
+    Private Sub VolumeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VolumeToolStripMenuItem.Click
+        ShellandWait("sndvol.exe")
+    End Sub
 End Class

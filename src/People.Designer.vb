@@ -162,6 +162,7 @@ Partial Class People
         Me.txtID.ReadOnly = True
         Me.txtID.Size = New System.Drawing.Size(80, 20)
         Me.txtID.TabIndex = 2
+        Me.txtID.TabStop = False
         '
         'txtIDD
         '

@@ -2,7 +2,7 @@
 ' A Document keeps its paragraphs (text and font) in memory. PrintOut prints them on the default
 ' printer through System.Drawing.Printing; with no printer that throws InvalidPrinterException, as
 ' printing from Word would fail. Spelling checks are handed on to hunspell with the en_US dictionary
-' (Debian's hunspell and hunspell-en-us), run in its pipe mode.
+' (Debian's hunspell and hunspell-en-us).
 Imports System.Drawing
 Imports System.Drawing.Printing
 Imports System.IO
@@ -33,11 +33,8 @@ Namespace Global.Microsoft.Office.Interop.Word
         ''' <summary>Hunspell's suggestions for one word; empty when the word is spelled right.</summary>
         Public Function GetSpellingSuggestions(ByVal Word As String) As SpellingSuggestions
             Dim found As New List(Of SpellingSuggestion)
-            For Each miss As KeyValuePair(Of String, String()) In Hunspell.Check(New String() {Word})
-                For Each suggestion As String In miss.Value
-                    found.Add(New SpellingSuggestion(suggestion))
-                Next
-                Exit For
+            For Each suggestion As String In Hunspell.Suggestions(Word)
+                found.Add(New SpellingSuggestion(suggestion))
             Next
             Return New SpellingSuggestions(found)
         End Function
@@ -73,13 +70,9 @@ Namespace Global.Microsoft.Office.Interop.Word
         ''' <summary>Each misspelled word of the document's text, in order, checked when read.</summary>
         Public ReadOnly Property SpellingErrors As ProofreadingErrors
             Get
-                Dim lines As New List(Of String)
-                For Each p As Paragraph In _paragraphs
-                    lines.Add(p.Text)
-                Next
                 Dim found As New List(Of Range)
-                For Each miss As KeyValuePair(Of String, String()) In Hunspell.Check(lines)
-                    found.Add(New Range(Nothing, Nothing, miss.Key))
+                For Each word As String In Hunspell.Misspelled(Text.Replace(vbCr, vbLf))
+                    found.Add(New Range(Nothing, Nothing, word))
                 Next
                 Return New ProofreadingErrors(found)
             End Get
@@ -94,7 +87,11 @@ Namespace Global.Microsoft.Office.Interop.Word
             Using pd As New PrintDocument
                 Dim nextParagraph As Integer = 0
                 AddHandler pd.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
-                                             nextParagraph = DrawPage(e.Graphics, e.MarginBounds, nextParagraph)
+                                             ' Drawn in points; the margins come in hundredths of an inch.
+                                             e.Graphics.PageUnit = GraphicsUnit.Point
+                                             Dim m As Rectangle = e.MarginBounds
+                                             Dim area As New RectangleF(m.X * 0.72F, m.Y * 0.72F, m.Width * 0.72F, m.Height * 0.72F)
+                                             nextParagraph = DrawPage(e.Graphics, area, nextParagraph)
                                              e.HasMorePages = nextParagraph < _paragraphs.Count
                                          End Sub
                 pd.Print()
@@ -102,22 +99,43 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Sub
 
         ''' <summary>Draws paragraphs from first on while they fit; returns the next one to draw.</summary>
-        Friend Function DrawPage(ByVal g As Graphics, ByVal area As RectangleF, ByVal first As Integer) As Integer
+        Private Function DrawPage(ByVal g As Graphics, ByVal area As RectangleF, ByVal first As Integer) As Integer
             Dim y As Single = area.Top
             Dim i As Integer = first
             Do While i < _paragraphs.Count
-                Dim p As Paragraph = _paragraphs(i)
-                Using f As GdiFont = p.Font.ToGdiFont()
-                    Dim text As String = If(p.Text = "", " ", p.Text)
-                    Dim height As Single = g.MeasureString(text, f, CInt(area.Width)).Height
+                Using f As GdiFont = _paragraphs(i).Font.ToGdiFont()
+                    Dim lines As List(Of String) = WrapLines(g, _paragraphs(i).Text, f, area.Width)
+                    Dim lineHeight As Single = g.MeasureString("Ag", f).Height
                     ' A paragraph that does not fit goes to the next page, unless it is the page's first.
-                    If y + height > area.Bottom AndAlso i > first Then Exit Do
-                    g.DrawString(text, f, Brushes.Black, New RectangleF(area.Left, y, area.Width, height))
-                    y += height
+                    If y + lines.Count * lineHeight > area.Bottom AndAlso i > first Then Exit Do
+                    For Each line As String In lines
+                        g.DrawString(line, f, Brushes.Black, area.Left, y)
+                        y += lineHeight
+                    Next
                 End Using
                 i += 1
             Loop
             Return i
+        End Function
+
+        ''' <summary>
+        ''' Breaks a paragraph into lines at spaces. Mono's printer Graphics does not lay text out in a
+        ''' rectangle reliably, so lines are broken here and each is drawn at a point.
+        ''' </summary>
+        Private Shared Function WrapLines(ByVal g As Graphics, ByVal text As String, ByVal f As GdiFont, ByVal width As Single) As List(Of String)
+            Dim lines As New List(Of String)
+            Dim line As String = ""
+            For Each word As String In text.Split(" "c)
+                Dim longer As String = If(line = "", word, line & " " & word)
+                If line <> "" AndAlso g.MeasureString(longer, f).Width > width Then
+                    lines.Add(line)
+                    line = word
+                Else
+                    line = longer
+                End If
+            Next
+            lines.Add(line)
+            Return lines
         End Function
 
         Friend ReadOnly Property Text As String
@@ -309,51 +327,46 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Property
     End Class
 
-    ''' <summary>Runs "hunspell -a -d en_US" (pipe mode) over some lines of text.</summary>
+    ''' <summary>Runs hunspell with the en_US dictionary over some text.</summary>
     Friend NotInheritable Class Hunspell
-        ''' <summary>Each misspelled word in order, with hunspell's suggestions (possibly none).</summary>
-        Friend Shared Function Check(ByVal lines As IEnumerable(Of String)) As List(Of KeyValuePair(Of String, String()))
-            Dim info As New ProcessStartInfo("hunspell", "-a -d en_US -i utf-8")
+        ''' <summary>Each misspelled word of the text, in order ("hunspell -l" lists them).</summary>
+        Friend Shared Function Misspelled(ByVal text As String) As String()
+            Return Run("-l", text).Split(New Char() {ChrW(10), ChrW(13)}, StringSplitOptions.RemoveEmptyEntries)
+        End Function
+
+        ''' <summary>Hunspell's suggestions for a word, none when it is spelled right.</summary>
+        Friend Shared Function Suggestions(ByVal word As String) As String()
+            ' Pipe mode; "^" makes hunspell read the line as text, never as a command. It answers
+            ' "*" (right), "& word count offset: s1, s2" (suggestions) or "# word offset" (none).
+            For Each line As String In Split(Run("-a", "^" & Replace(Replace(If(word, ""), vbCr, " "), vbLf, " ")), vbLf)
+                If line.StartsWith("& ") Then
+                    Return line.Substring(line.IndexOf(": ") + 2).TrimEnd(ChrW(13)).Split(New String() {", "}, StringSplitOptions.RemoveEmptyEntries)
+                End If
+            Next
+            Return New String() {}
+        End Function
+
+        Private Shared Function Run(ByVal mode As String, ByVal text As String) As String
+            Dim info As New ProcessStartInfo("hunspell", mode & " -d en_US -i utf-8")
             info.UseShellExecute = False
             info.RedirectStandardInput = True
             info.RedirectStandardOutput = True
             info.StandardOutputEncoding = New UTF8Encoding(False)
             info.CreateNoWindow = True
-            ' "^" makes hunspell read the rest of a line as text, never as a command.
-            Dim input As New StringBuilder
-            For Each line As String In lines
-                For Each part As String In Split(If(line, "").Replace(vbCrLf, vbLf).Replace(vbCr, vbLf), vbLf)
-                    input.Append("^").Append(part).Append(vbLf)
-                Next
-            Next
-            Dim output As String
             Using proc As Process = Process.Start(info)
                 ' Written from another thread, so neither pipe can fill up while the other waits.
                 Dim writer As New Threading.Thread(Sub()
                                                         Using stream As Stream = proc.StandardInput.BaseStream
-                                                            Dim bytes() As Byte = New UTF8Encoding(False).GetBytes(input.ToString())
+                                                            Dim bytes() As Byte = New UTF8Encoding(False).GetBytes(text & vbLf)
                                                             stream.Write(bytes, 0, bytes.Length)
                                                         End Using
                                                     End Sub)
                 writer.Start()
-                output = proc.StandardOutput.ReadToEnd()
+                Dim output As String = proc.StandardOutput.ReadToEnd()
                 writer.Join()
                 proc.WaitForExit()
+                Return output
             End Using
-
-            ' "& word count offset: s1, s2" has suggestions, "# word offset" has none.
-            Dim found As New List(Of KeyValuePair(Of String, String()))
-            For Each line As String In Split(output, vbLf)
-                line = line.TrimEnd(ChrW(13))
-                If line.StartsWith("& ") Then
-                    Dim colon As Integer = line.IndexOf(": ")
-                    Dim suggestions() As String = line.Substring(colon + 2).Split(New String() {", "}, StringSplitOptions.RemoveEmptyEntries)
-                    found.Add(New KeyValuePair(Of String, String())(line.Split(" "c)(1), suggestions))
-                ElseIf line.StartsWith("# ") Then
-                    found.Add(New KeyValuePair(Of String, String())(line.Split(" "c)(1), New String() {}))
-                End If
-            Next
-            Return found
         End Function
     End Class
 
