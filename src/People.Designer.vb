@@ -59,6 +59,7 @@ Partial Class People
         Me.Label12 = New System.Windows.Forms.Label()
         Me.txtNotes = New System.Windows.Forms.TextBox()
         Me.picLogo = New System.Windows.Forms.PictureBox()
+        Me.btnSave = New System.Windows.Forms.Button()
         CType(Me.SelectListPeopleBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BindingNavigator1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.BindingNavigator1.SuspendLayout()
@@ -373,11 +374,21 @@ Partial Class People
         Me.picLogo.TabIndex = 26
         Me.picLogo.TabStop = False
         '
+        'btnSave
+        '
+        Me.btnSave.Location = New System.Drawing.Point(445, 269)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(75, 23)
+        Me.btnSave.TabIndex = 27
+        Me.btnSave.Text = "Save"
+        Me.btnSave.UseVisualStyleBackColor = True
+        '
         'People
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(534, 412)
+        Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.picLogo)
         Me.Controls.Add(Me.txtNotes)
         Me.Controls.Add(Me.Label12)
@@ -455,4 +466,5 @@ Partial Class People
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents txtNotes As System.Windows.Forms.TextBox
     Friend WithEvents picLogo As System.Windows.Forms.PictureBox
+    Friend WithEvents btnSave As System.Windows.Forms.Button
 End Class

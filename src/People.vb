@@ -85,6 +85,47 @@ Public Class People
         End If
     End Sub
 
+    ''' <summary>
+    ''' Saves the card: with txtID empty as a new contact (AddPeople), otherwise over the contact of
+    ''' that ID (UpdatePeople). Form1's contacts tree, grid and e-mail lists are then reloaded.
+    ''' </summary>
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+        If txtLast.Text = "" Then
+            MessageBox.Show("Enter a Last Name")
+            Exit Sub
+        End If
+        Dim objConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=Journal.mdb;")
+        Dim objCommand As OleDbCommand
+        Try
+            objConnection.Open()
+            objCommand = New OleDbCommand(If(txtID.Text = "", "AddPeople", "UpdatePeople"), objConnection)
+            objCommand.CommandType = CommandType.StoredProcedure
+            ' Parameters bind by position, in the order the saved queries take them, the ID last.
+            objCommand.Parameters.Add("@Firstname", OleDbType.VarChar, 255).Value = txtFirst.Text
+            objCommand.Parameters.Add("@Lastname", OleDbType.VarChar, 255).Value = txtLast.Text
+            objCommand.Parameters.Add("@Email", OleDbType.VarChar, 255).Value = txtEmail.Text
+            objCommand.Parameters.Add("@Mobilephone", OleDbType.VarChar, 255).Value = txtMobile.Text
+            objCommand.Parameters.Add("@Homephone", OleDbType.VarChar, 255).Value = txtHome.Text
+            objCommand.Parameters.Add("@Workphone", OleDbType.VarChar, 255).Value = txtWork.Text
+            objCommand.Parameters.Add("@Address", OleDbType.VarChar, 255).Value = txtAddress.Text
+            objCommand.Parameters.Add("@City", OleDbType.VarChar, 255).Value = txtCity.Text
+            objCommand.Parameters.Add("@State", OleDbType.VarChar, 255).Value = cmbState.Text
+            objCommand.Parameters.Add("@Zip", OleDbType.VarChar, 255).Value = txtZip.Text
+            objCommand.Parameters.Add("@Notes", OleDbType.VarChar, 255).Value = txtNotes.Text
+            If txtID.Text <> "" Then objCommand.Parameters.Add("@ID", OleDbType.Integer, 32).Value = CInt(txtID.Text)
+            objCommand.ExecuteNonQuery()
+        Catch ex As OleDbException
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        Finally
+            objConnection.Close()
+        End Try
+        Form1.Loadtree2()
+        Form1.DirectConnect()
+        Form1.GetContacts()
+        Me.Hide()
+    End Sub
+
     Private Sub SelectListPeopleBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SelectListPeopleBindingSource.CurrentChanged
         ShowPicture()
     End Sub

@@ -2,19 +2,6 @@
 Public Class ReminderAndFavoritesTests
     Inherits ProgramTest
 
-    ''' <summary>What the speech stand-in reports speaking while the action runs.</summary>
-    Private Shared Function Spoken(ByVal action As Action) As String()
-        Dim output As New StringWriter
-        Dim oldOut As TextWriter = Console.Out
-        Console.SetOut(output)
-        Try
-            action()
-        Finally
-            Console.SetOut(oldOut)
-        End Try
-        Return output.ToString().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("SpVoice: ")).ToArray()
-    End Function
-
     Private Shared Function ReminderAt(ByVal time As String) As Reminder
         Dim r = Global.OrganizerX.My.MyProject.Forms.Reminder
         r.Show()

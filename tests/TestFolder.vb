@@ -89,6 +89,19 @@ Public MustInherit Class ProgramTest
         Return texts
     End Function
 
+    ''' <summary>What the speech stand-in reports speaking while the action runs.</summary>
+    Protected Shared Function Spoken(ByVal action As Action) As String()
+        Dim output As New StringWriter
+        Dim oldOut As TextWriter = Console.Out
+        Console.SetOut(output)
+        Try
+            action()
+        Finally
+            Console.SetOut(oldOut)
+        End Try
+        Return output.ToString().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("SpVoice: ")).ToArray()
+    End Function
+
     ''' <summary>Raises a list view's ColumnClick as a click on that header does.</summary>
     Protected Shared Sub ClickColumn(ByVal list As ListView, ByVal column As Integer)
         GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {New ColumnClickEventArgs(column)})
