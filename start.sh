@@ -4,6 +4,7 @@
 set -euo pipefail
 top=$(cd "$(dirname "$0")" && pwd)
 dotnet build -c Debug -nologo -v q "$top/src/OrganizerX.vbproj" >/dev/null
+bash "$top/printer.sh" || echo "No printer: printing will fail." >&2
 mkdir -p "${1:-$top/work}"
 cd "${1:-$top/work}"
 export MONO_IOMAP=all PATH="$top/stubs/bin:$PATH"

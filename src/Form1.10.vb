@@ -19,13 +19,16 @@ Partial Public Class Form1
         UpdateSmtp()
     End Sub
 
-    ''' <summary>Opens the web mail of the provider chosen in cmbSmtp, as tsCB does, on the web tab.</summary>
+    ''' <summary>
+    ''' Opens the web mail of the provider chosen in cmbSmtp on the web tab: choosing it in tsCB does
+    ''' (tsCB_SelectedIndexChanged).
+    ''' </summary>
     Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
         tsCB.Text = cmbSmtp.Text
-        tsCB_SelectedIndexChanged(sender, e)
         TabControl1.SelectedIndex = 2
     End Sub
 
+    ' The tab's two Mail buttons: Gmail and Hotmail, the providers its help text (rtbTom) names.
     Private Sub Button34_Click(sender As Object, e As EventArgs) Handles Button34.Click
         GmailToolStripMenuItem_Click_1(sender, e)
         TabControl1.SelectedIndex = 2
@@ -55,7 +58,7 @@ Partial Public Class Form1
             End Using
             txtResponse.Text = "Mail Sent to " & cmbSend.Text
         Catch ex As Exception
-            ' SmtpException says only "Failure sending mail."; the reason is in the inner exception.
+            ' An SmtpException's own message is general; the reason is in its inner exception.
             txtResponse.Text = ex.Message & If(ex.InnerException Is Nothing, "", " " & ex.InnerException.Message)
         End Try
         Timer4.Enabled = True
@@ -132,7 +135,9 @@ Partial Public Class Form1
             MessageBox.Show("Select a Misspelled Word and a Suggestion")
             Exit Sub
         End If
-        If rtbBody.Find(ListBox1.SelectedItem.ToString, RichTextBoxFinds.WholeWord Or RichTextBoxFinds.MatchCase) >= 0 Then
+        Dim at As Integer = rtbBody.Find(ListBox1.SelectedItem.ToString, RichTextBoxFinds.WholeWord Or RichTextBoxFinds.MatchCase)
+        If at >= 0 Then
+            rtbBody.Select(at, ListBox1.SelectedItem.ToString.Length)
             rtbBody.SelectedText = ListBox2.SelectedItem.ToString
             ListBox1.Items.RemoveAt(ListBox1.SelectedIndex)
         End If

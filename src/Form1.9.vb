@@ -35,13 +35,19 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    ''' <summary>Draws as many lines as fit between the margins; the rest go on the next page.</summary>
+    ''' <summary>
+    ''' Draws as many lines as fit between the margins; the rest go on the next page. It draws in
+    ''' points: in the default unit, Mono's printer graphics takes MarginBounds' hundredths of an inch
+    ''' for points, and the lines past about three quarters of a page would fall off it.
+    ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim margins As New RectangleF(e.MarginBounds.Left * 0.72F, e.MarginBounds.Top * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
         Dim lineHeight As Single = rtbList.Font.GetHeight(e.Graphics)
-        Dim linesPerPage As Integer = CInt(Math.Floor(e.MarginBounds.Height / lineHeight))
+        Dim linesPerPage As Integer = CInt(Math.Floor(margins.Height / lineHeight))
         Dim count As Integer = 0
         Do While count < linesPerPage AndAlso streamToPrint.Peek() <> -1
-            e.Graphics.DrawString(streamToPrint.ReadLine(), rtbList.Font, Brushes.Black, e.MarginBounds.Left, e.MarginBounds.Top + count * lineHeight)
+            e.Graphics.DrawString(streamToPrint.ReadLine(), rtbList.Font, Brushes.Black, margins.Left, margins.Top + count * lineHeight)
             count += 1
         Loop
         e.HasMorePages = streamToPrint.Peek() <> -1
@@ -80,10 +86,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Copies the chosen field of the contact that Loadtree lists, replacing the whole clipboard
-    ''' content as tsEmail_Click_1 does.
+    ''' Copies the field of the contact that Loadtree lists which the user chose, replacing the whole
+    ''' clipboard content as tsEmail_Click_1 does. Loadtree's Nodes.Clear moves the selection node by
+    ''' node (Action Unknown), which must not overwrite what the user copied.
     ''' </summary>
     Private Sub TreeView1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView1.AfterSelect
+        If e.Action = TreeViewAction.Unknown Then Exit Sub
         Dim t = New DataObject()
         t.SetData(e.Node.Text)
         Clipboard.SetDataObject(t)

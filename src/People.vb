@@ -53,9 +53,12 @@ Public Class People
 
     ''' <summary>
     ''' An empty card for a new contact. The binding source gets an empty list, so nothing typed
-    ''' here is written into a loaded contact, and txtID stays empty to mark the card as new.
+    ''' here is written into a loaded contact, and txtID stays empty to mark the card as new. Form1's
+    ''' Timer3 (started by its View menu) is stopped: it would copy the grid's selected ID into the
+    ''' empty txtID, and the new card would be saved over that contact.
     ''' </summary>
     Public Sub ClearFields()
+        Form1.Timer3.Enabled = False
         ShowList(GetType(SelectListPeople))
         BindingNavigator1.Enabled = False
     End Sub

@@ -29,6 +29,7 @@ Namespace Global.SpeechLib
     Public Class SpVoice
         Private Shared _voices As List(Of ISpeechObjectToken)
         Private Shared _lastWaveFile As String
+        Private Shared _waveNumber As Integer
         Private ReadOnly _speaking As New List(Of Process)
         Private _voice As ISpeechObjectToken
         Private _streams As Integer
@@ -86,15 +87,25 @@ Namespace Global.SpeechLib
             info.CreateNoWindow = True
             Dim speaking As Process = Process.Start(info)
             _lastWaveFile = waveFile
-            Using input As New StreamWriter(speaking.StandardInput.BaseStream, New UTF8Encoding(False))
-                input.Write(Text)
-            End Using
+            ' Fed from another thread, so a long text does not hold up an asynchronous Speak.
+            Dim feeding As New Threading.Thread(Sub()
+                                                     Try
+                                                         Using input As New StreamWriter(speaking.StandardInput.BaseStream, New UTF8Encoding(False))
+                                                             input.Write(Text)
+                                                         End Using
+                                                     Catch ex As IOException
+                                                         ' Stopped by SVSFPurgeBeforeSpeak before it had read everything.
+                                                     End Try
+                                                 End Sub)
+            feeding.IsBackground = True
+            feeding.Start()
             If (Flags And SpeechVoiceSpeakFlags.SVSFlagsAsync) <> 0 Then
                 SyncLock _speaking
                     _speaking.RemoveAll(Function(p) p.HasExited)
                     _speaking.Add(speaking)
                 End SyncLock
             Else
+                feeding.Join()
                 speaking.WaitForExit()
                 speaking.Dispose()
             End If
@@ -108,12 +119,14 @@ Namespace Global.SpeechLib
             End Get
         End Property
 
+        ''' <summary>The next speech-n.wav that is not there yet and not handed out before.</summary>
         Private Shared Function NewWaveFile() As String
-            Dim n As Integer = 1
-            Do While File.Exists(Path.Combine(Path.GetTempPath(), "speech-" & n & ".wav"))
-                n += 1
-            Loop
-            Return Path.Combine(Path.GetTempPath(), "speech-" & n & ".wav")
+            SyncLock GetType(SpVoice)
+                Do
+                    _waveNumber += 1
+                Loop While File.Exists(Path.Combine(Path.GetTempPath(), "speech-" & _waveNumber & ".wav"))
+                Return Path.Combine(Path.GetTempPath(), "speech-" & _waveNumber & ".wav")
+            End SyncLock
         End Function
 
         ''' <summary>espeak-ng --voices, read once: language, age/gender, name, file, other languages.</summary>

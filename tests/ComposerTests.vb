@@ -1,6 +1,5 @@
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Reflection
 
 ''' <summary>
 ''' A mail server of tests/mailservers.py on 127.0.0.1 at a free port, for one test. It stops when
@@ -44,8 +43,9 @@ Public NotInheritable Class MailServer
         Return Directory.GetFiles(Folder, "*.eml").OrderBy(Function(f) CInt(Path.GetFileNameWithoutExtension(f))).Select(Function(f) File.ReadAllText(f)).ToArray()
     End Function
 
+    ''' <summary>Stops the server as Ctrl+C would (SIGTERM), so that it stops what it started itself.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        server.Kill()
+        Process.Start("kill", CStr(server.Id)).WaitForExit()
         server.WaitForExit()
         Directory.Delete(Folder, True)
     End Sub
@@ -66,25 +66,7 @@ Public Class ComposerTests
         Main.txtEmailAddress.Text = "ann@example.com"
         Main.txtPOP3Server.Text = "127.0.0.1"
         Main.txtPOP3.Text = CStr(pop3Port)
-    End Sub
-
-    ''' <summary>Runs an action, answering the file dialog it opens as a user does: types the name and presses Open or Save.</summary>
-    Private Shared Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal fileName As String, ByVal action As Action)
-        Dim part = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
-        Dim answerer As New Timer With {.Interval = 100}
-        AddHandler answerer.Tick, Sub()
-                                      If Application.OpenForms.Cast(Of Form).Contains(CType(part("form"), Form)) Then
-                                          answerer.Stop()
-                                          CType(part("fileNameComboBox"), ComboBox).Text = fileName
-                                          CType(part("openSaveButton"), Button).PerformClick()
-                                      End If
-                                  End Sub
-        answerer.Start()
-        Try
-            action()
-        Finally
-            answerer.Dispose()
-        End Try
+        Main.TabControl1.SelectedIndex = 3
     End Sub
 
     <Fact>
@@ -101,9 +83,9 @@ Public Class ComposerTests
             Assert.Equal("Mail Sent to bob@example.com", Main.txtResponse.Text)
             Assert.True(Main.Timer4.Enabled)
             Dim mail As String = smtp.Messages().Single()
-            Console.WriteLine(mail)
             Assert.Contains("Subject: Lunch", mail)
             Assert.Contains("See you at noon.", mail)
+            Assert.Contains("filename=notes.txt", mail)
             Assert.Contains(Convert.ToBase64String(Text.Encoding.ASCII.GetBytes("Bring the maps")), mail)
         End Using
     End Sub
@@ -111,6 +93,7 @@ Public Class ComposerTests
     <Fact>
     Public Sub AttachmentOverTenMillionBytesIsRefused()
         Main.Show()
+        Main.TabControl1.SelectedIndex = 3
         Using big As New FileStream("big.bin", FileMode.Create)
             big.SetLength(10000001)
         End Using
@@ -121,15 +104,14 @@ Public Class ComposerTests
     End Sub
 
     <Theory>
-    <InlineData("", "to")>
-    <InlineData("bob@example.com", "Failure sending mail.")>
+    <InlineData("", "Parameter name: to")>
+    <InlineData("bob@example.com", "Connection refused")>
     Public Sub SendShowsWhyItFailed(ByVal recipient As String, ByVal told As String)
         Settings(MailServer.FreePort())
         Main.cmbSend.Text = recipient
         Main.rtbBody.Text = "Hello"
         Assert.Empty(Answer(Sub() Main.Button2.PerformClick()))
         Assert.Contains(told, Main.txtResponse.Text)
-        Console.WriteLine(Main.txtResponse.Text)
     End Sub
 
     <Theory>
@@ -139,7 +121,6 @@ Public Class ComposerTests
         Using pop3 As New MailServer("pop3", "ann", "secret")
             Settings(0, pop3.Port, password)
             Main.Button32.PerformClick()
-            Console.WriteLine(Main.txtResponse.Text)
             Assert.StartsWith("+OK", Main.txtResponse.Text)
             Assert.Contains(answer, Main.txtResponse.Text)
         End Using
@@ -148,6 +129,7 @@ Public Class ComposerTests
     <Fact>
     Public Sub SpellCheckListsTheMisspeltWordAndReplacePutsTheSuggestionInItsPlace()
         Main.Show()
+        Main.TabControl1.SelectedIndex = 3
         Main.rtbBody.Text = "See you tomorow at noon."
         Main.Button8.PerformClick()
         Assert.Equal({"tomorow"}, Main.ListBox1.Items.Cast(Of String)())
@@ -160,9 +142,10 @@ Public Class ComposerTests
 
     <Fact>
     Public Sub SaveYourEmailInfoKeepsTheSettingsForLoadData()
-        Settings(2525, 1110)
+        Main.Show()
         Main.cmbSmtp.SelectedItem = "Gmail"
         Settings(2525, 1110)
+        Main.TabControl1.SelectedIndex = 6
         Assert.Equal({"Update Succeeded!!!"}, Answer(Sub() Main.Button25.PerformClick()))
         Main.cmbSmtp.SelectedItem = "AOL"
         Main.cmbSmtp.SelectedItem = "Gmail"
@@ -171,16 +154,110 @@ Public Class ComposerTests
     End Sub
 
     <Fact>
+    Public Sub SaveYourEmailInfoAsksForAProviderFirst()
+        Main.Show()
+        Main.TabControl1.SelectedIndex = 6
+        Assert.Equal({"Select your Email Provider"}, Answer(Sub() Main.Button25.PerformClick()))
+    End Sub
+
+    <Fact>
     Public Sub SaveAsThenLoadFileKeepsTheLettersText()
         Main.Show()
         Main.rtbBody.Text = "Dear Bob, see you at noon."
-        AnswerFileDialog(Main.SaveFileDialog1, Path.GetFullPath("letter.rtf"), Sub() Main.SaveAsToolStripMenuItem.PerformClick())
+        ChooseFile(Main.SaveFileDialog1, Path.GetFullPath("letter.rtf"), Sub() Main.SaveAsToolStripMenuItem.PerformClick())
         Using saved As New RichTextBox
             saved.LoadFile("letter.rtf")
-            Assert.Equal("Dear Bob, see you at noon.", saved.Text)
+            ' The RTF ends with a paragraph mark.
+            Assert.Equal("Dear Bob, see you at noon." & vbLf, saved.Text)
         End Using
         File.WriteAllText("plain.txt", "Dear Ann, thanks.")
-        AnswerFileDialog(Main.OpenFileDialog1, Path.GetFullPath("plain.txt"), Sub() Main.LaodFileToolStripMenuItem.PerformClick())
+        ChooseFile(Main.OpenFileDialog1, Path.GetFullPath("plain.txt"), Sub() Main.LaodFileToolStripMenuItem.PerformClick())
         Assert.Equal("Dear Ann, thanks.", Main.rtbBody.Text)
+    End Sub
+
+    <Theory>
+    <InlineData("Button36", "Yahoo Mail")>
+    <InlineData("Button34", "Gmail")>
+    <InlineData("Button35", "HotMail")>
+    Public Sub MailButtonsOpenAProvidersWebMailOnTheWebTab(ByVal button As String, ByVal provider As String)
+        Main.Show()
+        Main.TabControl1.SelectedIndex = 6
+        Main.cmbSmtp.SelectedItem = "Yahoo Mail"
+        CType(Main.Controls.Find(button, True).Single(), Button).PerformClick()
+        Assert.Equal({provider, provider, "2"}, {Main.cmbSmtp.Text, Main.tsCB.Text, CStr(Main.TabControl1.SelectedIndex)})
+    End Sub
+
+    <Fact>
+    Public Sub UseYourEmailSettingsLoadsTheProvidersSavedSettings()
+        Main.Show()
+        Main.cmbSmtp.SelectedItem = "Gmail"
+        Run("UpdateSmtp", "127.0.0.1", "2525", "ann", "ann@example.com", "secret", "1110", "127.0.0.1", CInt(Main.txtSmtpID.Text))
+        Main.TabControl1.SelectedIndex = 3
+        Main.Button28.PerformClick()
+        Assert.Equal("Sending as ann@example.com through 127.0.0.1:2525", Main.txtResponse.Text)
+    End Sub
+
+    <Fact>
+    Public Sub NetBrowseThisEmailShowsTheRecipientsContact()
+        AddContact("Bob", "Stone", "bob@example.com")
+        Main.Show()
+        Main.TabControl1.SelectedIndex = 3
+        Main.cmbSend.Text = "bob@example.com"
+        Main.Button38.PerformClick()
+        Dim people = Global.OrganizerX.My.MyProject.Forms.People
+        Assert.True(people.Visible)
+        Assert.Equal({"Bob", "Stone"}, {people.txtFirst.Text, people.txtLast.Text})
+    End Sub
+
+    ''' <summary>Whether espeak-ng is still writing the speech stand-in's last WAV file.</summary>
+    Private Shared Function Reading() As Boolean
+        Return Directory.GetDirectories("/proc").Any(Function(p)
+                                                         Try
+                                                             Return File.ReadAllText(Path.Combine(p, "cmdline")).Contains(SpeechLib.SpVoice.LastWaveFile)
+                                                         Catch ex As IOException
+                                                             Return False
+                                                         Catch ex As UnauthorizedAccessException
+                                                             Return False
+                                                         End Try
+                                                     End Function)
+    End Function
+
+    <Fact>
+    Public Sub StopReadingStopsTheVoice()
+        Main.Show()
+        Main.TabControl1.SelectedIndex = 3
+        Main.tbarRateOfSpeech.Value = Main.tbarRateOfSpeech.Minimum
+        ' Some seconds of espeak-ng's work.
+        Main.rtbBody.Text = String.Join(" ", Enumerable.Repeat("A long letter.", 2000))
+        Spoken(Sub() Main.Button23.PerformClick())
+        Try
+            Assert.True(Reading())
+            Main.Button37.PerformClick()
+            Dim waiting = Stopwatch.StartNew()
+            Do While Reading() AndAlso waiting.ElapsedMilliseconds < 500
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.False(Reading())
+        Finally
+            File.Delete(SpeechLib.SpVoice.LastWaveFile)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VolumeStartsTheVolumeProgramWithNoErrorBox()
+        Main.Show()
+        Main.TabControl1.SelectedIndex = 3
+        Assert.Empty(Answer(Sub() Main.Button6.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub PrintLeavesTheLetterInAPdf()
+        Dim letter As String = "Dear Bob " & Guid.NewGuid().ToString("N")
+        Main.Show()
+        Main.TabControl1.SelectedIndex = 3
+        Main.rtbBody.Text = letter
+        Dim start As Date = Now
+        Assert.Empty(Answer(Sub() Main.Button22.PerformClick()))
+        Assert.Contains(letter, PrintedPdf(start, letter))
     End Sub
 End Class

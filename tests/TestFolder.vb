@@ -102,6 +102,57 @@ Public MustInherit Class ProgramTest
         Return output.ToString().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith("SpVoice: ")).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Runs an action that shows that file dialog, answered with that file: the dialog opens on the
+    ''' FileName it is given, and its Open/Save button is pressed on the modal form Mono shows for it.
+    ''' </summary>
+    Protected Shared Sub ChooseFile(ByVal dialog As FileDialog, ByVal fileName As String, ByVal action As Action)
+        dialog.FileName = fileName
+        Dim chooser As New Timer With {.Interval = 100}
+        AddHandler chooser.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                         If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                                             chooser.Stop()
+                                             CType(f.AcceptButton, Button).PerformClick()
+                                         End If
+                                     Next
+                                 End Sub
+        chooser.Start()
+        Try
+            action()
+        Finally
+            chooser.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The text of the PDF that cups-pdf wrote (into $HOME/PDF, or its ANONYMOUS folder) since start
+    ''' and that holds text, waiting up to a minute for it; "" if none. The file is deleted.
+    ''' </summary>
+    Protected Shared Function PrintedPdf(ByVal start As Date, ByVal text As String) As String
+        Dim folders = {Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"), "/var/spool/cups-pdf/ANONYMOUS"}
+        Dim waiting = Stopwatch.StartNew()
+        Do While waiting.Elapsed.TotalSeconds < 60
+            For Each pdf In folders.Where(AddressOf Directory.Exists).SelectMany(Function(d) Directory.GetFiles(d, "*.pdf"))
+                If File.GetLastWriteTime(pdf) < start.AddSeconds(-2) Then Continue For
+                Dim pdftotext = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim printed As String = pdftotext.StandardOutput.ReadToEnd()
+                pdftotext.WaitForExit()
+                ' pdftotext gives a ligature such as "ff" as one character, U+FB00 to U+FB06.
+                Dim ligatures = {"ff", "fi", "fl", "ffi", "ffl", "st", "st"}
+                For i As Integer = 0 To ligatures.Length - 1
+                    printed = printed.Replace(ChrW(&HFB00 + i), ligatures(i))
+                Next
+                If printed.Contains(text) Then
+                    File.Delete(pdf)
+                    Return printed
+                End If
+            Next
+            Threading.Thread.Sleep(250)
+        Loop
+        Return ""
+    End Function
+
     ''' <summary>Raises a list view's ColumnClick as a click on that header does.</summary>
     Protected Shared Sub ClickColumn(ByVal list As ListView, ByVal column As Integer)
         GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {New ColumnClickEventArgs(column)})

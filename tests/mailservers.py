@@ -6,7 +6,7 @@
   mailservers.py pop3 PORT USER PASSWORD FOLDER Debian's dovecot (dovecot-pop3d), POP3 only, no SSL,
                                                 one user from a passwd-file; its files go in FOLDER.
 """
-import argparse, os, pwd, signal, subprocess, sys, time, warnings
+import argparse, ctypes, grp, os, pwd, signal, subprocess, sys, time, warnings
 
 def smtp(port, folder):
     with warnings.catch_warnings():
@@ -35,9 +35,11 @@ def pop3(port, user, password, folder):
         os.chown(d, owner.pw_uid, owner.pw_gid)
     with open(os.path.join(folder, "users"), "w") as f:
         f.write(f"{user}:{{PLAIN}}{password}\n")
+    # Not as root, dovecot runs everything as this user and chroots nothing.
     unprivileged = "" if me.pw_uid == 0 else (
         f"default_internal_user = {me.pw_name}\ndefault_login_user = {me.pw_name}\n"
-        f"default_internal_group = {pwd.getpwuid(me.pw_uid).pw_gid}\n")
+        f"default_internal_group = {grp.getgrgid(me.pw_gid).gr_name}\n"
+        "service anvil {\n  chroot =\n}\nservice pop3-login {\n  chroot =\n}\n")
     conf = os.path.join(folder, "dovecot.conf")
     with open(conf, "w") as f:
         f.write(f"""base_dir = {folder}/run
@@ -68,7 +70,9 @@ service pop3-login {{
   }}
 }}
 """)
-    server = subprocess.Popen(["dovecot", "-F", "-c", conf])
+    # Dovecot stops with this script, even when it is killed (PR_SET_PDEATHSIG).
+    server = subprocess.Popen(["dovecot", "-F", "-c", conf],
+                              preexec_fn=lambda: ctypes.CDLL(None).prctl(1, signal.SIGTERM))
     print(f"POP3 on 127.0.0.1:{port}, user {user}", flush=True)
     try:
         while time.monotonic() < deadline and server.poll() is None:
