@@ -76,9 +76,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button39_Click(sender As Object, e As EventArgs) Handles Button39.Click
-        People.ClearFields()
-        People.picLogo.Visible = False
-        People.Show()
+        NewToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub Button41_Click(sender As Object, e As EventArgs) Handles Button41.Click

@@ -11,14 +11,7 @@ Public Class People
     ''' Every contact (the SelectAllPeople query), navigable with BindingNavigator1.
     ''' </summary>
     Public Sub LoadData()
-        Try
-            ShowList(Program.StoreDB.GetMessages)
-        Catch ex As OleDbException
-            MessageBox.Show(ex.Message)
-            Exit Sub
-        End Try
-        BindingNavigator1.Enabled = True
-        picLogo.Visible = True
+        ShowFound(AddressOf Program.StoreDB.GetMessages)
     End Sub
 
     ''' <summary>
@@ -26,14 +19,7 @@ Public Class People
     ''' </summary>
     Public Sub Databindid()
         Program.StoreDB.PCName = txtIDD.Text
-        Try
-            ShowList(Program.StoreDB.GetSelectID)
-        Catch ex As OleDbException
-            MessageBox.Show(ex.Message)
-            Exit Sub
-        End Try
-        BindingNavigator1.Enabled = True
-        picLogo.Visible = True
+        ShowFound(AddressOf Program.StoreDB.GetSelectID)
     End Sub
 
     ''' <summary>
@@ -41,8 +27,13 @@ Public Class People
     ''' </summary>
     Public Sub dATABINDf()
         Program.StoreDB.PCName = Form1.cmbBrowser.Text
+        ShowFound(AddressOf Program.StoreDB.GetEmailx)
+    End Sub
+
+    ''' <summary>Shows the contacts a StoreDB query finds, navigable; a failed query is reported.</summary>
+    Private Sub ShowFound(ByVal query As Func(Of DataTable))
         Try
-            ShowList(Program.StoreDB.GetEmailx)
+            ShowList(query())
         Catch ex As OleDbException
             MessageBox.Show(ex.Message)
             Exit Sub
