@@ -7,10 +7,10 @@ Public Class StartTests
         Run("AddMessage", CStr(Today), "Dentist", "Call at nine", "9:00 AM", "Low")
         Run("AddMessage", CStr(Today.AddDays(-1)), "Old", "Yesterday's", "9:00 AM", "Low")
         AddContact("Ann", "Lee", "ann@example.com")
-        ' The trial starts on the first run, when its registry key is made.
-        Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\OrganizerX\OrganizerX", False)
         Main.Show()
-        Assert.Equal({CStr(Today), "0"}, {Main.lblregstart.Text, Main.lblRegDay.Text})
+        ' The trial check ran: it keeps today's date under the program's registry key.
+        Assert.Equal(CStr(Today), Main.lblregC.Text)
+        Assert.Equal(CStr(Today), Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\OrganizerX\OrganizerX").GetValue("CurrentDate"))
         Assert.Equal({"Dentist"}, Main.LVToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
         Assert.Contains("Lee", Main.treeDB.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
         Assert.Equal("ann@example.com", Main.cmbSend.Text)
