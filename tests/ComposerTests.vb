@@ -252,7 +252,7 @@ Public Class ComposerTests
 
     <Fact>
     Public Sub PrintLeavesTheLetterInAPdf()
-        Dim letter As String = "Dear Bob " & Guid.NewGuid().ToString("N")
+        Dim letter As String = "Dear Bob " & Guid.NewGuid().ToString("N").ToUpper()
         Main.Show()
         Main.TabControl1.SelectedIndex = 3
         Main.rtbBody.Text = letter

@@ -127,7 +127,8 @@ Public MustInherit Class ProgramTest
 
     ''' <summary>
     ''' The text of the PDF that cups-pdf wrote (into $HOME/PDF, or its ANONYMOUS folder) since start
-    ''' and that holds text, waiting up to a minute for it; "" if none. The file is deleted.
+    ''' and that holds text, waiting up to a minute for it; "" if none. The file is deleted. Text to
+    ''' look for is best in capitals: pdftotext can't read the printer font's ligatures, such as "ff".
     ''' </summary>
     Protected Shared Function PrintedPdf(ByVal start As Date, ByVal text As String) As String
         Dim folders = {Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"), "/var/spool/cups-pdf/ANONYMOUS"}
@@ -138,11 +139,6 @@ Public MustInherit Class ProgramTest
                 Dim pdftotext = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 Dim printed As String = pdftotext.StandardOutput.ReadToEnd()
                 pdftotext.WaitForExit()
-                ' pdftotext gives a ligature such as "ff" as one character, U+FB00 to U+FB06.
-                Dim ligatures = {"ff", "fi", "fl", "ffi", "ffl", "st", "st"}
-                For i As Integer = 0 To ligatures.Length - 1
-                    printed = printed.Replace(ChrW(&HFB00 + i), ligatures(i))
-                Next
                 If printed.Contains(text) Then
                     File.Delete(pdf)
                     Return printed

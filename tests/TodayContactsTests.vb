@@ -49,7 +49,7 @@ Public Class TodayContactsTests
 
     <Fact>
     Public Sub PrintListLeavesAPdfWithTheListsLinesOnTwoPages()
-        Dim lines = {"Milk " & Guid.NewGuid().ToString("N")}.Concat(Enumerable.Range(1, 70).Select(Function(i) "Item " & i)).ToArray()
+        Dim lines = {"Milk " & Guid.NewGuid().ToString("N").ToUpper()}.Concat(Enumerable.Range(1, 70).Select(Function(i) "Item " & i)).ToArray()
         ShowTab(0)
         Main.rtbList.Text = String.Join(vbLf, lines)
         Dim start As Date = Now
