@@ -257,13 +257,13 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Function
     End Class
 
-    ''' <summary>Misspelled words as ranges, 1-based.</summary>
-    Public Class ProofreadingErrors
+    ''' <summary>A Word collection: indexed from 1, and a missing index fails as in Word.</summary>
+    Public Class WordCollection(Of T)
         Implements IEnumerable
 
-        Private ReadOnly _items As List(Of Range)
+        Private ReadOnly _items As List(Of T)
 
-        Friend Sub New(ByVal items As List(Of Range))
+        Friend Sub New(ByVal items As List(Of T))
             _items = items
         End Sub
 
@@ -273,7 +273,7 @@ Namespace Global.Microsoft.Office.Interop.Word
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal Index As Integer) As Range
+        Default Public ReadOnly Property Item(ByVal Index As Integer) As T
             Get
                 If Index < 1 OrElse Index > _items.Count Then Throw New COMException("The requested member of the collection does not exist.")
                 Return _items(Index - 1)
@@ -285,32 +285,22 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Function
     End Class
 
-    ''' <summary>Suggested spellings, 1-based.</summary>
-    Public Class SpellingSuggestions
-        Implements IEnumerable
+    ''' <summary>Misspelled words as ranges.</summary>
+    Public Class ProofreadingErrors
+        Inherits WordCollection(Of Range)
 
-        Private ReadOnly _items As List(Of SpellingSuggestion)
+        Friend Sub New(ByVal items As List(Of Range))
+            MyBase.New(items)
+        End Sub
+    End Class
+
+    ''' <summary>Suggested spellings.</summary>
+    Public Class SpellingSuggestions
+        Inherits WordCollection(Of SpellingSuggestion)
 
         Friend Sub New(ByVal items As List(Of SpellingSuggestion))
-            _items = items
+            MyBase.New(items)
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _items.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal Index As Integer) As SpellingSuggestion
-            Get
-                If Index < 1 OrElse Index > _items.Count Then Throw New COMException("The requested member of the collection does not exist.")
-                Return _items(Index - 1)
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _items.GetEnumerator()
-        End Function
     End Class
 
     Public Class SpellingSuggestion
