@@ -164,26 +164,13 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Sub
     End Class
 
+    ''' <summary>A document's paragraphs.</summary>
     Public Class Paragraphs
-        Private ReadOnly _items As List(Of Paragraph)
+        Inherits WordCollection(Of Paragraph)
 
         Friend Sub New(ByVal items As List(Of Paragraph))
-            _items = items
+            MyBase.New(items)
         End Sub
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _items.Count
-            End Get
-        End Property
-
-        ''' <summary>1-based, as in Word.</summary>
-        Default Public ReadOnly Property Item(ByVal Index As Integer) As Paragraph
-            Get
-                If Index < 1 OrElse Index > _items.Count Then Throw New COMException("The requested member of the collection does not exist.")
-                Return _items(Index - 1)
-            End Get
-        End Property
     End Class
 
     Public Class Paragraph
