@@ -27,6 +27,7 @@ Partial Public Class Form1
             Regmachine.SetValue("StartDate", lblregstart.Text)
             Regmachine.SetValue("Days", 0)
         End If
+        lblregstart.Text = Regmachine.GetValue("StartDate")
         Dim [CDate] As New Date
 
         [CDate] = Today

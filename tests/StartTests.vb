@@ -17,6 +17,30 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TrialCountsTheDaysSinceTheSavedStartDate()
+        Const keyName As String = "SOFTWARE\OrganizerX\OrganizerX"
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey(keyName).SetValue("StartDate", CStr(Today.AddDays(-12)))
+        Dim expired As Boolean
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f In Application.OpenForms.OfType(Of Expire).ToArray()
+                                        expired = True
+                                        f.DialogResult = DialogResult.Cancel
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            Main.Show()
+            Assert.Equal("12", Main.lblRegDay.Text)
+            Assert.Equal("12", Microsoft.Win32.Registry.LocalMachine.OpenSubKey(keyName).GetValue("Days"))
+            Assert.False(expired)
+        Finally
+            closer.Dispose()
+            Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\OrganizerX")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SecondClickOnAColumnHeaderReversesTheOrder()
         For Each subject As String In {"Beta", "Alpha", "Gamma"}
             Run("AddMessage", CStr(Today), subject, "text", "9:00 AM", "Low")

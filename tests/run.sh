@@ -6,7 +6,7 @@ cd "$(dirname "$0")"
 dotnet build -c Debug -nologo -v q OrganizerX.Tests.vbproj || exit 1
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 results=$(mktemp)
-PATH="$PWD/../stubs/bin:$PATH" MONO_IOMAP=all xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
+PATH="$PWD/../stubs/bin:$PATH" MONO_IOMAP=all MONO_REGISTRY_PATH="$(mktemp -d)" xvfb-run -a mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
     bin/Debug/net48/OrganizerX.Tests.dll -noshadow -xml "$results"
 python3 - "$results" <<'PY'
 import sys, xml.etree.ElementTree as ET
