@@ -25,10 +25,10 @@ Public Class Reminder
     End Function
 
     Private Sub btnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
-        ' The timer runs only for a spoken reminder with a time chosen. Hide rather than Close
-        ' ends ShowDialog without disposing the form, so Timer3 keeps running.
+        ' The timer runs only for a spoken reminder with a time chosen. Setting DialogResult rather
+        ' than Close ends ShowDialog without disposing the form, so Timer3 keeps running.
         Timer3.Enabled = chkReminder.Checked AndAlso ChosenTime().HasValue
-        Me.Hide()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>

@@ -2,19 +2,38 @@
 Public Class ReminderAndFavoritesTests
     Inherits ProgramTest
 
-    Private Shared Function ReminderAt(ByVal time As String) As Reminder
+    ''' <summary>
+    ''' Presses the main window's Set Audio Reminder, as a user does, and answers the dialog it opens
+    ''' with the note, that time and Set. Fails if the dialog did not open.
+    ''' </summary>
+    Private Shared Function SetReminder(ByVal time As String) As Reminder
         Dim r = Global.OrganizerX.My.MyProject.Forms.Reminder
-        r.Show()
-        r.txtBody.Text = "Call Bob"
-        r.chkReminder.Checked = True
-        r.ComboBox1.Text = time
+        Dim answered As Boolean
+        Dim answer As New Timer With {.Interval = 100}
+        AddHandler answer.Tick, Sub()
+                                    If r.Visible AndAlso Not answered Then
+                                        answered = True
+                                        r.txtBody.Text = "Call Bob"
+                                        r.chkReminder.Checked = True
+                                        r.ComboBox1.Text = time
+                                        r.btnSet.PerformClick()
+                                    End If
+                                End Sub
+        answer.Start()
+        Try
+            Main.ToolStripButton12.PerformClick()
+        Finally
+            answer.Dispose()
+        End Try
+        Assert.True(answered)
         Return r
     End Function
 
     <Fact>
-    Public Sub ReminderSpeaksTheNoteOnceWhenItsTimeHasCome()
-        Dim r = ReminderAt(Now.ToString("h:mm tt", Globalization.CultureInfo.InvariantCulture))
-        r.btnSet.PerformClick()
+    Public Sub ReminderSpeaksOnceAndTheDialogOpensAgainWithNoTimeChosen()
+        Main.Show()
+        Dim r = SetReminder(Now.ToString("h:mm tt", Globalization.CultureInfo.InvariantCulture))
+        Assert.True(Main.CanFocus)
         Dim ticking = Stopwatch.StartNew()
         Assert.Equal({"SpVoice: Call Bob"}, Spoken(Sub()
                                                       Do While ticking.ElapsedMilliseconds < 2500
@@ -23,12 +42,7 @@ Public Class ReminderAndFavoritesTests
                                                       Loop
                                                   End Sub))
         Assert.False(r.Timer3.Enabled)
-    End Sub
-
-    <Fact>
-    Public Sub ReminderWithNoTimeChosenSaysNothing()
-        Dim r = ReminderAt("Choose")
-        r.btnSet.PerformClick()
+        SetReminder("Choose")
         Assert.False(r.Timer3.Enabled)
         Assert.Empty(Spoken(Sub() r.Timer3_Tick(r, EventArgs.Empty)))
     End Sub
