@@ -76,7 +76,6 @@ Partial Class Form1
         Me.lvMessages.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.lvMessages.FullRowSelect = True
         Me.lvMessages.GridLines = True
-        Me.lvMessages.HotTracking = True
         Me.lvMessages.HoverSelection = True
         Me.lvMessages.Location = New System.Drawing.Point(5, 113)
         Me.lvMessages.Margin = New System.Windows.Forms.Padding(7)
