@@ -43,7 +43,7 @@ Partial Public Class Form1
         edit.txtSubject.Text = lvMessages.SelectedItems(0).SubItems(4).Text
         edit.txtMessage.Text = lvMessages.SelectedItems(0).SubItems(5).Text
         edit.cmbP.Text = lvMessages.SelectedItems(0).SubItems(6).Text
-        edit.Show()
+        edit.Show(Me)
 
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public Class Form1
         'Close the database connection
         CloseConnection()
 
-        edit.Show()
+        edit.Show(Me)
     End Sub
 
     Public Sub DeleteRecord()

@@ -104,6 +104,19 @@ Public Class TodayContactsTests
     End Sub
 
     <Fact>
+    Public Sub EditFormClosedByItsFrameLeavesTheMainWindowOpen()
+        Run("AddMessage", CStr(Today), "Taxes", "File them", "1:00 PM", "Low")
+        ShowTab(1)
+        Main.btnShowAll.PerformClick()
+        Main.lvMessages.Items(0).Selected = True
+        Main.Button10.PerformClick()
+        Dim edit = Global.OrganizerX.My.MyProject.Forms.edit
+        edit.Close()
+        Assert.True(edit.IsDisposed)
+        Assert.True(Main.Visible)
+    End Sub
+
+    <Fact>
     Public Sub ExportButtonsHandMessagesAndContactsToExcel()
         Run("AddMessage", CStr(Today), "Dentist", "Call at nine", "9:00 AM", "Low")
         AddContact("Ann", "Lee", "ann@example.com")
