@@ -16,6 +16,16 @@ Public Class TodayContactsTests
         Main.TabControl1.SelectedIndex = index
     End Sub
 
+    ''' <summary>A message opened in the edit form by the Messages tab's Edit button.</summary>
+    Private Shared Function MessageInTheEditForm() As edit
+        Run("AddMessage", CStr(Today), "Taxes", "File them", "1:00 PM", "Low")
+        ShowTab(1)
+        Main.btnShowAll.PerformClick()
+        Main.lvMessages.Items(0).Selected = True
+        Main.Button10.PerformClick()
+        Return Global.OrganizerX.My.MyProject.Forms.edit
+    End Function
+
     <Fact>
     Public Sub AddOnTodayListsTheMessageAndWarnsOfAnEmptyField()
         ShowTab(0)
@@ -87,12 +97,7 @@ Public Class TodayContactsTests
 
     <Fact>
     Public Sub MessageIsEditedAndDeletedThroughTheEditForm()
-        Run("AddMessage", CStr(Today), "Taxes", "File them", "1:00 PM", "Low")
-        ShowTab(1)
-        Main.btnShowAll.PerformClick()
-        Main.lvMessages.Items(0).Selected = True
-        Main.Button10.PerformClick()
-        Dim edit = Global.OrganizerX.My.MyProject.Forms.edit
+        Dim edit = MessageInTheEditForm()
         Assert.Equal("Taxes", edit.txtSubject.Text)
         edit.txtMessage.Text = "File them now"
         edit.UpdateToolStripMenuItem.PerformClick()
@@ -105,12 +110,7 @@ Public Class TodayContactsTests
 
     <Fact>
     Public Sub EditFormClosedByItsFrameLeavesTheMainWindowOpen()
-        Run("AddMessage", CStr(Today), "Taxes", "File them", "1:00 PM", "Low")
-        ShowTab(1)
-        Main.btnShowAll.PerformClick()
-        Main.lvMessages.Items(0).Selected = True
-        Main.Button10.PerformClick()
-        Dim edit = Global.OrganizerX.My.MyProject.Forms.edit
+        Dim edit = MessageInTheEditForm()
         edit.Close()
         Assert.True(edit.IsDisposed)
         Assert.True(Main.Visible)
