@@ -206,6 +206,8 @@ Partial Public Class edit
 
 #End Region
     Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        ' While the whole program ends, its owner is closing too and is not shown again.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
 
         ' Needs an Owner, because the owning form is shown again as this one closes.
         Me.Owner.Show()

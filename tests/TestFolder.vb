@@ -68,6 +68,22 @@ Public MustInherit Class ProgramTest
         End Get
     End Property
 
+    ''' <summary>Main shown on the tab of that index, as its menu item opens it.</summary>
+    Protected Shared Sub ShowTab(ByVal index As Integer)
+        Main.Show()
+        Main.TabControl1.SelectedIndex = index
+    End Sub
+
+    ''' <summary>A message opened in the edit form by the Messages tab's Edit button.</summary>
+    Protected Shared Function MessageInTheEditForm() As edit
+        Run("AddMessage", CStr(Today), "Taxes", "File them", "1:00 PM", "Low")
+        ShowTab(1)
+        Main.btnShowAll.PerformClick()
+        Main.lvMessages.Items(0).Selected = True
+        Main.Button10.PerformClick()
+        Return Global.OrganizerX.My.MyProject.Forms.edit
+    End Function
+
     ''' <summary>Runs an action, answering each message box it shows; returns their texts.</summary>
     Protected Shared Function Answer(ByVal action As Action, Optional ByVal result As DialogResult = DialogResult.OK) As List(Of String)
         Dim texts As New List(Of String)

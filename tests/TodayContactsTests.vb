@@ -10,22 +10,6 @@ Public Class TodayContactsTests
         Return Global.OrganizerX.My.MyProject.Forms.People
     End Function
 
-    ''' <summary>Main shown on the tab of that index, as its menu item opens it.</summary>
-    Private Shared Sub ShowTab(ByVal index As Integer)
-        Main.Show()
-        Main.TabControl1.SelectedIndex = index
-    End Sub
-
-    ''' <summary>A message opened in the edit form by the Messages tab's Edit button.</summary>
-    Private Shared Function MessageInTheEditForm() As edit
-        Run("AddMessage", CStr(Today), "Taxes", "File them", "1:00 PM", "Low")
-        ShowTab(1)
-        Main.btnShowAll.PerformClick()
-        Main.lvMessages.Items(0).Selected = True
-        Main.Button10.PerformClick()
-        Return Global.OrganizerX.My.MyProject.Forms.edit
-    End Function
-
     <Fact>
     Public Sub AddOnTodayListsTheMessageAndWarnsOfAnEmptyField()
         ShowTab(0)

@@ -33,6 +33,9 @@ Public Class WebAndToolsTests
 
     <Fact>
     Public Sub ClosingTheMainWindowEndsTheProgram()
+        ' An edit form that its Exit only hid is still open, owned by the main window, as the program ends.
+        Dim edit = MessageInTheEditForm()
+        edit.ExitToolStripMenuItem.PerformClick()
         Dim closer As New Timer With {.Interval = 300}
         AddHandler closer.Tick, Sub()
                                     closer.Stop()
@@ -42,5 +45,6 @@ Public Class WebAndToolsTests
         ' The program's message loop, as My.Application runs it: it returns once the program ends.
         Answer(Sub() Application.Run(Main))
         Assert.False(Main.Visible)
+        Assert.True(edit.IsDisposed)
     End Sub
 End Class
