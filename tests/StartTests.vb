@@ -2,6 +2,9 @@
 Public Class StartTests
     Inherits ProgramTest
 
+    ''' <summary>Where the program keeps the trial's dates and days.</summary>
+    Private Const KeyName As String = "SOFTWARE\OrganizerX\OrganizerX"
+
     <Fact>
     Public Sub MainWindowListsTodaysMessagesAndTheContactsTree()
         Run("AddMessage", CStr(Today), "Dentist", "Call at nine", "9:00 AM", "Low")
@@ -10,7 +13,7 @@ Public Class StartTests
         Main.Show()
         ' The trial check ran: it keeps today's date under the program's registry key.
         Assert.Equal(CStr(Today), Main.lblregC.Text)
-        Assert.Equal(CStr(Today), Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\OrganizerX\OrganizerX").GetValue("CurrentDate"))
+        Assert.Equal(CStr(Today), Microsoft.Win32.Registry.LocalMachine.OpenSubKey(KeyName).GetValue("CurrentDate"))
         Assert.Equal({"Dentist"}, Main.LVToday.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(4).Text))
         Assert.Contains("Lee", Main.treeDB.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
         Assert.Equal("ann@example.com", Main.cmbSend.Text)
@@ -18,8 +21,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub TrialCountsTheDaysSinceTheSavedStartDate()
-        Const keyName As String = "SOFTWARE\OrganizerX\OrganizerX"
-        Microsoft.Win32.Registry.LocalMachine.CreateSubKey(keyName).SetValue("StartDate", CStr(Today.AddDays(-12)))
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey(KeyName).SetValue("StartDate", CStr(Today.AddDays(-12)))
         Dim expired As Boolean
         Dim closer As New Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
@@ -32,7 +34,7 @@ Public Class StartTests
         Try
             Main.Show()
             Assert.Equal("12", Main.lblRegDay.Text)
-            Assert.Equal("12", Microsoft.Win32.Registry.LocalMachine.OpenSubKey(keyName).GetValue("Days"))
+            Assert.Equal("12", Microsoft.Win32.Registry.LocalMachine.OpenSubKey(KeyName).GetValue("Days"))
             Assert.False(expired)
         Finally
             closer.Dispose()
