@@ -159,6 +159,7 @@ Partial Public Class Form1
             CloseConnection()
         Catch Excep As OleDbException
             MessageBox.Show(Excep.Message)
+            CloseConnection()
         End Try
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

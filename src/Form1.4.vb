@@ -199,10 +199,9 @@ Partial Public Class Form1
             objCommand = New OleDbCommand("SelectAll", objConnection)
             objCommand.CommandType = CommandType.StoredProcedure
             objDataReader = objCommand.ExecuteReader
-            ' The list is cleared only when rows come back, so an empty result leaves the earlier
-            ' items on screen.
+            ' Cleared before the rows are read, so an empty result leaves an empty list.
+            lvMessages.Items.Clear()
             If objDataReader.HasRows Then
-                lvMessages.Items.Clear()
                 Do While objDataReader.Read
                     Dim objitm As New ListViewItem
                     objitm.ImageIndex = 0
@@ -226,6 +225,7 @@ Partial Public Class Form1
             CloseConnection()
         Catch ex As OleDb.OleDbException
             MessageBox.Show(ex.Message)
+            CloseConnection()
         End Try
     End Sub
 
@@ -266,6 +266,7 @@ Partial Public Class Form1
             CloseConnection()
         Catch ex As OleDb.OleDbException
             MessageBox.Show(ex.Message)
+            CloseConnection()
         End Try
 
     End Sub
@@ -302,7 +303,11 @@ Partial Public Class Form1
     Public Sub CheckFileSize()
 
         Dim myFile As System.IO.FileInfo
-        ' TextBox2 must hold a path, normally set by AttachSize.
+        ' TextBox2 holds a path, normally set by AttachSize; empty or typed, it may name no file.
+        If Not My.Computer.FileSystem.FileExists(TextBox2.Text) Then
+            Label15.Text = " No Attachment"
+            Exit Sub
+        End If
         myFile = My.Computer.FileSystem.GetFileInfo(TextBox2.Text)
         Label15.Text = "File Attached!Size: " & myFile.Length & " byte(s)"
         ' The limit is 10,000,000 bytes. A file of exactly that size passes.
@@ -428,6 +433,7 @@ Partial Public Class Form1
 
         Catch ex As OleDb.OleDbException
             MessageBox.Show(ex.Message)
+            CloseConnection()
 
         End Try
     End Sub
@@ -468,6 +474,7 @@ Partial Public Class Form1
             LoadMessages()
         Catch ex As OleDb.OleDbException
             MessageBox.Show(ex.Message)
+            CloseConnection()
 
         End Try
     End Sub
@@ -559,8 +566,8 @@ Partial Public Class Form1
             objCommand.Parameters.Add("@TimeX", OleDbType.VarChar, 255).Value = txtTime.Text
 
             objCommand.Parameters.Add("@Priority", OleDbType.VarChar, 255).Value = cmbP.Text
-            ' CInt throws on an empty txtID, for example after Button17 clears it. That is not an
-            ' OleDbException, so it reaches the caller.
+            ' CInt throws on an empty txtID, for example after Button17 clears it; the handler
+            ' below shows that error too.
             objCommand.Parameters.Add("@ID", OleDbType.Integer, 32).Value = CInt(txtID.Text)
             intRowsAffected = objCommand.ExecuteNonQuery
             objConnection.Close()
@@ -571,8 +578,9 @@ Partial Public Class Form1
 
                 Exit Sub
             End If
-        Catch ex As OleDb.OleDbException
+        Catch ex As Exception
             MessageBox.Show(ex.Message)
+            objConnection.Close()
         End Try
     End Sub
 

@@ -65,8 +65,7 @@ Partial Public Class Form1
             objCommand.Parameters.Add("@Priority", OleDb.OleDbType.VarChar, 255).Value = edit.cmbP.Text
             ' OLE DB binds stored-procedure parameters by position, not by name, so this order
             ' must match the order UpdateMessages declares them, with the ID last. CInt throws on
-            ' empty or non-numeric text, and that error is not an OleDbException, so it leaves
-            ' this method.
+            ' empty or non-numeric text, and the handler below shows that error too.
             objCommand.Parameters.Add("@ID", OleDb.OleDbType.Integer, 32).Value = CInt(edit.txtUpdateID.Text)
 
 
@@ -78,18 +77,18 @@ Partial Public Class Form1
 
             'If rows were not affected throw an exception
             If intRowsAffected = 0 Then
-                ' The handler below catches only OleDbException, so this exception reaches the
-                ' caller and LoadMessages is skipped. The connection is already closed at this
-                ' point.
+                ' The handler below shows it and LoadMessages is skipped. The connection is
+                ' already closed at this point.
                 Throw New Exception("Update Failed")
             End If
 
             LoadMessages()
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As Exception
 
             'Have OLE DB provider display an error message
             MessageBox.Show(ex.Message)
+            objConnection.Close()
         End Try
 
     End Sub
@@ -129,6 +128,8 @@ Partial Public Class Form1
 
             'Have OLE DB provider display an error message
             MessageBox.Show(ex.Message)
+            objConnection.Close()
+            Exit Sub
         End Try
 
         MsgBox("Update Succeeded!!!")
@@ -166,7 +167,8 @@ Partial Public Class Form1
 
         'If rows were not affected throw an exception
         If intRowsAffected = 0 Then
-            Throw New Exception("Delete Failed")
+            MsgBox("Delete Failed")
+            Exit Sub
         End If
         Me.RichTextBox1.Text = ""
         txtSubject.Text = ""
@@ -245,7 +247,9 @@ Partial Public Class Form1
         Title = "Information"    ' Define title.
         i = 0
         ' The record is loaded into the edit form before the prompt. The user sees what will be
-        ' deleted, and DeleteTable reads the ID from edit.txtUpdateID filled here.
+        ' deleted, and DeleteTable reads the ID from edit.txtUpdateID filled here. With no message
+        ' selected Loadform loads nothing, so only a record the edit form shows may be deleted.
+        If lvMessages.SelectedItems.Count = 0 AndAlso Not edit.Visible Then Exit Sub
         Loadform()
         Response = MessageBox.Show(Me, msg, Title, MessageBoxButtons.OKCancel)    ' Display message.
 
@@ -321,8 +325,8 @@ Partial Public Class Form1
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim strpath As String = txtWebS.Text
-        ' The search text is appended unencoded, so a & or # in it cuts the q value short.
-        Me.WebBrowser1.Navigate("http://www.google.com/search?q=" & strpath)
+        ' EscapeDataString keeps a & or # in the search text from cutting the q value short.
+        Me.WebBrowser1.Navigate("http://www.google.com/search?q=" & Uri.EscapeDataString(strpath))
         Me.WebBrowser1.Visible = True
         Me.WebBrowser1.Show()
     End Sub
@@ -360,7 +364,7 @@ Partial Public Class Form1
                 objDataReader.Read()
 
                 ' Assigning a DBNull column to Text throws InvalidCastException, which the
-                ' OleDbException handler does not catch.
+                ' handler below shows before the reader and connection are closed.
                 People.txtID.Text = objDataReader("ID")
                 People.txtFirst.Text = objDataReader("Firstname")
                 People.txtLast.Text = objDataReader("Lastname")
@@ -376,7 +380,7 @@ Partial Public Class Form1
 
             End If
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
 
@@ -418,7 +422,7 @@ Partial Public Class Form1
 
             End If
 
-        Catch ex As OleDb.OleDbException
+        Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
 
@@ -532,13 +536,13 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim MytempDoc As Word.Document = New Word.Document
+        Dim MytempDoc As Word.Document
 
         Dim objWordApp As Word.Application = New Word.Application
         objWordApp.Visible = False
 
+        MytempDoc = objWordApp.Documents.Add()
         With MytempDoc
-            MytempDoc = objWordApp.Documents.Add()
             .Paragraphs(1).Range.Font.Bold = True
             .Paragraphs(1).Range.Font.Name = FontDialog1.Font.Name
             .Paragraphs(1).Range.Font.Size = FontDialog1.Font.Size
@@ -623,7 +627,7 @@ Partial Public Class Form1
     End Sub
 
     Public Sub ClearKill()
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         DataGridView1.ClearSelection()
     End Sub
     Private Sub ClearDATAGRIDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearDATAGRIDToolStripMenuItem.Click

@@ -129,6 +129,7 @@ Partial Public Class Form1
             CloseConnection()
         Catch ex As OleDbException
             MessageBox.Show(ex.Message)
+            CloseConnection()
         End Try
     End Sub
     Private Sub Button43_Click(sender As Object, e As EventArgs) Handles Button43.Click
@@ -238,8 +239,9 @@ Partial Public Class Form1
         OpenFileDialog1.ShowDialog()
         Dim fs1 As FileStream = New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
         Dim sr1 As StreamReader = New StreamReader(fs1)
-        ' Assigning Text shows the file as plain text, so RTF control words are not interpreted.
-        rtbBody.Text = sr1.ReadToEnd()
+        ' An RTF file, such as Save As writes, is shown formatted; any other file as plain text.
+        Dim fileText As String = sr1.ReadToEnd()
+        If fileText.StartsWith("{\rtf") Then rtbBody.Rtf = fileText Else rtbBody.Text = fileText
         fs1.Close()
         sr1.Close()
     End Sub

@@ -48,16 +48,17 @@ Public Class IEBar
         '============================================
         'Initialize Variables
         '============================================
-        iTimeOut = 5
+        iTimeOut = 5000
         sResponse = ""
 
 
         sMyPing = New Ping
         ' txtIP is empty when the lookup failed, so no ping is sent.
         If txtIP.Text = "" Then Exit Sub
-        ' The timeout is in milliseconds, so 5 means 5 ms. Any status other than Success or
+        ' The timeout is in milliseconds, so 5000 means 5 seconds. Any status other than Success or
         ' TimedOut leaves Label3 blank, as Clearall set it.
         mypingreply = sMyPing.Send(txtIP.Text, iTimeOut)
+        sMyPing.Dispose()
 
         '============================================
         'Check Return Status and write result to screen

@@ -136,7 +136,7 @@ Public Class StoreDB
         ' Create and fill the dataset
         Dim ds As New DataSet
         da.Fill(ds, "LastnameX")
-        Return ds.Tables("People")
+        Return ds.Tables("LastnameX")
 
     End Function
 
@@ -248,6 +248,7 @@ Public Class StoreDB
 
         ' Create the data adapter object
         Dim da As New OleDbDataAdapter(cmd)
+        cmd.Parameters.Add("@Lastname", OleDbType.VarChar, 255).Value = PCName
         ' Create and fill the dataset
         Dim ds As New DataSet
         da.Fill(ds, "Lastname")

@@ -87,13 +87,13 @@ Partial Public Class edit
             MessageBox.Show("Add some text", "Title", MessageBoxButtons.OKCancel)
             Exit Sub
         End If
-        Dim oDoc As New Microsoft.Office.Interop.Word.Document
+        Dim oDoc As Microsoft.Office.Interop.Word.Document
         Dim oApp As New Microsoft.Office.Interop.Word.Application
 
         oApp.Visible = False
 
+        oDoc = oApp.Documents.Add()
         With oDoc
-            oDoc = oApp.Documents.Add()
 
             .Paragraphs(1).Range.Font.Bold = True
             .Paragraphs(1).Range.Font.Size = 14

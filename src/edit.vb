@@ -117,8 +117,9 @@ Partial Public Class edit
         lstCurList = Me.plistview
         'load file lines into memory
         strInfo = Read(gProfileFileLoc)
-        'reset sub item then repopulate
+        'reset sub item and items then repopulate
         lstSubItems.Clear()
+        lstCurList.Items.Clear()
 
 
 

@@ -101,6 +101,8 @@ Public Class ComposerTests
         Main.Button21.PerformClick()
         Assert.Equal("", Main.TextBox2.Text)
         Assert.Equal("Attachment is too Large", Main.Label15.Text)
+        Main.Button21.PerformClick()
+        Assert.Equal(" No Attachment", Main.Label15.Text)
     End Sub
 
     <Theory>
@@ -170,6 +172,8 @@ Public Class ComposerTests
             ' The RTF ends with a paragraph mark.
             Assert.Equal("Dear Bob, see you at noon." & vbLf, saved.Text)
         End Using
+        ChooseFile(Main.OpenFileDialog1, Path.GetFullPath("letter.rtf"), Sub() Main.LaodFileToolStripMenuItem.PerformClick())
+        Assert.Equal("Dear Bob, see you at noon." & vbLf, Main.rtbBody.Text)
         File.WriteAllText("plain.txt", "Dear Ann, thanks.")
         ChooseFile(Main.OpenFileDialog1, Path.GetFullPath("plain.txt"), Sub() Main.LaodFileToolStripMenuItem.PerformClick())
         Assert.Equal("Dear Ann, thanks.", Main.rtbBody.Text)

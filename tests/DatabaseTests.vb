@@ -23,6 +23,8 @@ Public Class DatabaseTests
         Dim db As New StoreDB
         db.PCName = "lee"
         Assert.Equal("Ann", db.GetLastname().Rows(0)("Firstname"))
+        Assert.Equal("Ann", db.GetLastname3().Rows(0)("Firstname"))
+        Assert.Equal({"Ames", "Lee"}, db.GetLastnameX().Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Lastname"))))
         db.PCName = "bob@example.com"
         Dim bob As DataRow = db.GetEmailx().Rows(0)
         db.PCName = CStr(bob("ID"))

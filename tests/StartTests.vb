@@ -59,7 +59,7 @@ Public Class StartTests
     <Fact>
     Public Sub EditListsTheItemsOfItsProfile()
         Directory.CreateDirectory(Path.Combine(Folder, "Profiles"))
-        File.WriteAllLines(Path.Combine(Folder, "Profiles", "Work.xml"), {"1,Buy milk,1,a", "2,Call Bob,1,b"})
+        File.WriteAllLines(Path.Combine(Folder, "Profiles", "Work.xml"), {"1,Buy milk,1,a", "2,Call Bob,1,b", "3,Milk,0,a|b"})
         TodoProfiles.AppPath = Folder & Path.DirectorySeparatorChar
         TodoProfiles.gstrProfile = "Work"
         Global.OrganizerX.My.MyProject.Forms.edit.Show()

@@ -27,6 +27,12 @@ Public Class TodayContactsTests
         ShowTab(0)
         Main.LVToday.Items(0).Selected = True
         Assert.Equal({"Dentist", "Call at nine", "High"}, {Main.txtSubject.Text, Main.RichTextBox1.Text, Main.cmbP.Text})
+        ' Update once New has emptied the ID box tells of the error and changes nothing.
+        Main.Button17.PerformClick()
+        Main.txtSubject.Text = "Dentist"
+        Main.RichTextBox1.Text = "Call at ten"
+        Assert.Single(Answer(Sub() Main.Button19.PerformClick()))
+        Assert.Equal("Call at nine", Main.LVToday.Items.Cast(Of ListViewItem).Single().SubItems(5).Text)
     End Sub
 
     <Fact>
@@ -83,6 +89,11 @@ Public Class TodayContactsTests
     Public Sub MessageIsEditedAndDeletedThroughTheEditForm()
         Dim edit = MessageInTheEditForm()
         Assert.Equal("Taxes", edit.txtSubject.Text)
+        ' Delete with no message selected leaves alone the one the hidden edit form still holds.
+        edit.ExitToolStripMenuItem.PerformClick()
+        Main.btnShowAll.PerformClick()
+        Assert.Empty(Answer(Sub() Main.Button11.PerformClick()))
+        Assert.Equal({"Taxes"}, Subjects(Main.lvMessages))
         edit.txtMessage.Text = "File them now"
         edit.UpdateToolStripMenuItem.PerformClick()
         Assert.Equal("File them now", Main.lvMessages.Items(0).SubItems(5).Text)
@@ -90,6 +101,8 @@ Public Class TodayContactsTests
         Assert.Equal({"Do you want to delete this Record!!!"}, Answer(Sub() edit.DeleteToolStripMenuItem.PerformClick()))
         Main.btnShowOnly.PerformClick()
         Assert.Empty(Main.lvMessages.Items)
+        ' Update of the record just deleted tells that it failed.
+        Assert.Equal({"Update Failed"}, Answer(Sub() edit.UpdateToolStripMenuItem.PerformClick()))
     End Sub
 
     <Fact>
@@ -123,6 +136,8 @@ Public Class TodayContactsTests
         Main.txtFindLast.Text = "lee"
         Main.Button47.PerformClick()
         Assert.Equal({"Ann"}, Main.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("Firstname").Value)))
+        Main.ClearDATAGRIDToolStripMenuItem.PerformClick()
+        Assert.Empty(Main.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
     End Sub
 
     <Fact>
