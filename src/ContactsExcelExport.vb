@@ -1,7 +1,7 @@
 Imports Microsoft.Office.Interop
 
 
-Module ExcelExport2
+Module ContactsExcelExport
 
     Private xlGeneral As Object
     Private xlBottom As Object
@@ -51,8 +51,8 @@ Module ExcelExport2
         oSheet.Cells(1, 11) = "Zip"
         oSheet.Cells(1, 12) = "Notes"
 
-        Dim ds As DataSet = GetMessages()
-        ' This name must match the one passed to Fill in GetMessages, or Tables returns Nothing
+        Dim ds As DataSet = GetPeople()
+        ' This name must match the one passed to Fill in GetPeople, or Tables returns Nothing
         ' and the loop fails.
         Dim table As DataTable = ds.Tables("People")
         Dim row As DataRow
@@ -90,7 +90,7 @@ Module ExcelExport2
     ''' This module's own copy. It reads every People row, not messages, from Journal.mdb in the
     ''' working directory.
     ''' </summary>
-    Public Function GetMessages() As DataSet
+    Public Function GetPeople() As DataSet
         Dim connectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=Journal.mdb"
         Dim selectSQL As String = "SELECT * FROM People"
         Dim connection As New OleDb.OleDbConnection(connectionString)

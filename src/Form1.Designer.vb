@@ -2595,8 +2595,8 @@ Partial Class Form1
         TreeNode21.Text = "Lastname"
         TreeNode21.ToolTipText = "Lastname"
         Me.TreeView1.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode21})
-        InitializeComponentPart2()
-        InitializeComponentPart3()
+        InitializeWebAndMessagesTabs()
+        InitializeTodayTab()
     End Sub
 
 End Class

@@ -15,15 +15,15 @@ Partial Public Class Form1
             MessageBox.Show(Me, "Field in all fields", "Warning")
             Exit Sub
         End If
-        EditTable2()
-        GetDateX()
+        EditToday()
+        LoadTodaysMessages()
     End Sub
 
     Public Sub Reload()
         On Error Resume Next
         DataGridView1.ColumnHeadersHeight = 35
         DataGridView1.ClearSelection()
-        DataGridView1.DataSource = Program.StoreDB.GetMessages
+        DataGridView1.DataSource = Program.StoreDB.GetPeople
         AddImage()
     End Sub
 
@@ -32,7 +32,7 @@ Partial Public Class Form1
         Reload()
     End Sub
 
-    Public Sub GetTodaylist2()
+    Public Sub GetMessagelist()
         On Error Resume Next
         ' Sub-item indexes 1 to 6 must follow the column order of lvMessages: ID, date, time,
         ' subject, message, priority. With no selection, SelectedItems(0) fails on each line, On
@@ -136,12 +136,12 @@ Partial Public Class Form1
 
     End Sub
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        GetTodaylist2()
+        GetMessagelist()
         edit.Show()
     End Sub
 
     Private Sub lvMessages_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lvMessages.MouseClick
-        GetTodaylist2()
+        GetMessagelist()
     End Sub
 
 
@@ -154,7 +154,7 @@ Partial Public Class Form1
         'Delete Record
         objCommand = New OleDb.OleDbCommand("DeleteMessage", objConnection)
         objCommand.CommandType = CommandType.StoredProcedure
-        ' The ID comes from the edit form, filled by Loadform or GetTodaylist2, not from the list
+        ' The ID comes from the edit form, filled by Loadform or GetMessagelist, not from the list
         ' selection directly.
         objCommand.Parameters.Add("@ID", OleDb.OleDbType.Integer, 32).Value = CInt(edit.txtUpdateID.Text)
         edit.Show()
@@ -175,23 +175,23 @@ Partial Public Class Form1
         LoadMessages()
     End Sub
 
-    Public Sub CreateBatch()
-        Dim sJunk As String = Me.txtGlam.Text
-        Me.txtGlam.Text = sJunk
+    Public Sub CreateJukeboxPage()
+        Dim pageText As String = Me.txtGlam.Text
+        Me.txtGlam.Text = pageText
         ' A relative path resolves against the current working directory, not the application
-        ' folder. The file is created or overwritten each time, and MapX opens it afterwards, so
-        ' CreateBatch must run first.
+        ' folder. The file is created or overwritten each time, and OpenJukeboxPage opens it
+        ' afterwards, so CreateJukeboxPage must run first.
         Dim s As New System.IO.StreamWriter("Jukebox.html")
-        s.Write(sJunk)
+        s.Write(pageText)
         s.Close()
     End Sub
-    Public Sub MapDriveX()
+    Public Sub ShowJukebox()
 
-        CreateBatch()
-        MapX()
+        CreateJukeboxPage()
+        OpenJukeboxPage()
 
     End Sub
-    Public Sub MapX()
+    Public Sub OpenJukeboxPage()
 
         ShellandWait("Jukebox.html")
         ' Tab indexes are positional. Reordering the pages of TabControl1 changes which page 8, 4
@@ -200,7 +200,7 @@ Partial Public Class Form1
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        MapDriveX()
+        ShowJukebox()
     End Sub
 
     Public Sub Loadform()
@@ -209,7 +209,7 @@ Partial Public Class Form1
         OpenConnection()
         objCommand = New OleDb.OleDbCommand("SelectMessage2", objConnection)
         objCommand.CommandType = CommandType.StoredProcedure
-        ' The record ID is read from the item's Tag here, while GetTodaylist2 reads it from
+        ' The record ID is read from the item's Tag here, while GetMessagelist reads it from
         ' sub-item 1. Both have to hold the same value.
         objCommand.Parameters.Add("@ID", OleDb.OleDbType.Integer, 32).Value = lvMessages.SelectedItems(0).Tag
         objDataReader = objCommand.ExecuteReader
@@ -339,7 +339,7 @@ Partial Public Class Form1
         On Error Resume Next
         LoadDataFilter()
         People.Show()
-        People.dATABINDf()
+        People.DataBindEmail()
 
     End Sub
 
@@ -476,7 +476,7 @@ Partial Public Class Form1
     Private Sub LoadTreeViewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadTreeViewToolStripMenuItem.Click
         TabControl1.SelectedIndex = 4
 
-        Loadtree2()
+        LoadPeopleTree()
 
     End Sub
 
@@ -486,7 +486,7 @@ Partial Public Class Form1
     End Sub
 
    
-    Public Sub DirectConnect()
+    Public Sub LoadContactsGrid()
         On Error Resume Next
         TabControl1.SelectedIndex = 4
 
@@ -514,18 +514,18 @@ Partial Public Class Form1
     End Sub
     Public Sub ViewDatabase()
         On Error Resume Next
-        DataPoint2()
+        ShowSelectedContact()
     End Sub
 
     Private Sub LoadDataGidToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadDataGidToolStripMenuItem.Click
         On Error Resume Next
         Dim x As Integer = 1
         Dim j As Integer
-        ' x = 1 picks the second column, unlike Timer3_Tick and DataPoint, which read the first.
+        ' x = 1 picks the second column, unlike Timer3_Tick and ListContacts, which read the first.
         ' The text is converted to Integer on assignment.
         j = DataGridView1.SelectedRows(0).Cells(x).Value.ToString()
         People.txtIDD.Text = j
-        DirectConnect()
+        LoadContactsGrid()
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
 
     End Sub
@@ -606,9 +606,9 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Public Sub DataPoint()
+    Public Sub ListContacts()
         On Error Resume Next
-        People.SelectListPeopleBindingSource.DataSource = Program.StoreDB.GetMessages
+        People.SelectListPeopleBindingSource.DataSource = Program.StoreDB.GetPeople
         People.picLogo.Visible = True
         People.BindingNavigator1.Enabled = True
         Dim x As Integer
@@ -626,21 +626,21 @@ Partial Public Class Form1
 
     End Sub
 
-    Public Sub ClearKill()
+    Public Sub ClearGrid()
         DataGridView1.DataSource = Nothing
         DataGridView1.ClearSelection()
     End Sub
     Private Sub ClearDATAGRIDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearDATAGRIDToolStripMenuItem.Click
-        ClearKill()
+        ClearGrid()
     End Sub
 
-    Public Sub DataPoint2()
+    Public Sub ShowSelectedContact()
         Dim x As Integer
         Dim j As Integer
         j = DataGridView1.SelectedRows(0).Cells(x).Value.ToString()
         People.txtIDD.Text = j
         People.Show()
-        People.Databindid()
+        People.DataBindID()
     End Sub
 
 End Class

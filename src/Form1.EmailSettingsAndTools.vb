@@ -39,7 +39,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>Puts the business card that picLogo shows into the letter, at the cursor.</summary>
-    Public Sub LoadPic2()
+    Public Sub InsertLogo()
         Clipboard.SetDataObject(picLogo.BackgroundImage)
         rtbBody.Select()
         rtbBody.Paste()

@@ -54,7 +54,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The business card that Insert Logo (LoadPic2) puts into a letter. The image is copied, so its
+    ''' The business card that Insert Logo puts into a letter. The image is copied, so its
     ''' file is not kept locked.
     ''' </summary>
     Private Sub Button40_Click(sender As Object, e As EventArgs) Handles Button40.Click
@@ -80,7 +80,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button41_Click(sender As Object, e As EventArgs) Handles Button41.Click
-        ExcelExport2.Main()
+        ContactsExcelExport.Main()
     End Sub
 
     ''' <summary>

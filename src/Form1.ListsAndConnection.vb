@@ -90,7 +90,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Public Sub FormatLVStatus1()
+    Public Sub FormatTodayList()
 
         Me.LVToday.Margin = New System.Windows.Forms.Padding(4)
         Me.LVToday.MultiSelect = False
@@ -107,7 +107,7 @@ Partial Public Class Form1
         Me.LVToday.Columns.Add("Message", 350, HorizontalAlignment.Left)
         Me.LVToday.Columns.Add("Priority", 150, HorizontalAlignment.Left)
     End Sub
-    Public Sub FormatLVStatus()
+    Public Sub FormatMessagesList()
 
         Me.lvMessages.Margin = New System.Windows.Forms.Padding(4)
         Me.lvMessages.MultiSelect = False
@@ -123,7 +123,7 @@ Partial Public Class Form1
         Me.lvMessages.Columns.Add("Message", 350, HorizontalAlignment.Left)
         Me.lvMessages.Columns.Add("Priority", 150, HorizontalAlignment.Left)
     End Sub
-    Public Sub GetDateX()
+    Public Sub LoadTodaysMessages()
         LVToday.Items.Clear()
         ' This runs outside the Try, so a connection failure reaches the caller instead of the
         ' message box below.
@@ -174,7 +174,7 @@ Partial Public Class Form1
         ' Open documents are closed before the application ends, so their host is not left
         ' running.
         CloseWord()
-        cREATEvbs()
+        CreateKillWordScript()
         ' This ends the whole application, so every other open form closes as well, not only this
         ' one.
         Application.Exit()

@@ -20,8 +20,8 @@ Partial Public Class Form1
         DateTimePicker3.Value = Today
         WebBrowser1.Navigate("http://www.organizer-vendor.example/Index5.html")
 
-        FormatLVStatus()
-        FormatLVStatus1()
+        FormatMessagesList()
+        FormatTodayList()
 
         picLogo.BackgroundImage = PictureBox9.BackgroundImage
 
@@ -36,14 +36,15 @@ Partial Public Class Form1
         ' voices installed this line fails and is skipped.
         cboVoxOptions.SelectedIndex = 0
 
-        ' GetDateXX reads its date from txtDate2, so it is filled here before any date query runs.
+        ' LoadMessagesOfDate reads its date from txtDate2, so it is filled here before any date
+        ' query runs.
         txtDate2.Text = DateTimePicker3.Value
         ' Index 6 is the page the About menu item opens.
         TabControl1.SelectedIndex = 6
-        GetDateX()
+        LoadTodaysMessages()
         GetContacts()
-        Loadtree2()
-        DirectConnect()
+        LoadPeopleTree()
+        LoadContactsGrid()
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         GetRounds()
 
@@ -86,7 +87,7 @@ Partial Public Class Form1
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         On Error Resume Next
-        cREATEvbs()
+        CreateKillWordScript()
         Me.Close()
         Application.Exit()
 
@@ -132,7 +133,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Public Sub Loadtree2()
+    Public Sub LoadPeopleTree()
         treeDB.Nodes.Clear()
         Dim tnPeople As TreeNode
         OpenConnection()
@@ -160,7 +161,7 @@ Partial Public Class Form1
         objCommand.CommandType = CommandType.StoredProcedure
         ' With no node selected this throws and the error is skipped.
         objCommand.Parameters.Add("@Lastname", OleDbType.VarChar, 50).Value = treeDB.SelectedNode.Text
-        PCName = treeDB.SelectedNode.Text
+        SearchValue = treeDB.SelectedNode.Text
         objDataReader = objCommand.ExecuteReader
 
         Do While objDataReader.Read
@@ -233,7 +234,7 @@ Partial Public Class Form1
         LoadMessages()
     End Sub
 
-    Public Sub GetDateXX()
+    Public Sub LoadMessagesOfDate()
 
         ' Cleared before the query, so a day with no messages shows an empty list.
         lvMessages.Items.Clear()
@@ -272,7 +273,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnShowOnly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowOnly.Click
-        GetDateXX()
+        LoadMessagesOfDate()
     End Sub
 
     Private Sub DateTimePicker3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker3.ValueChanged
@@ -403,7 +404,7 @@ Partial Public Class Form1
         GetTodaylist()
     End Sub
 
-    Public Sub ADDToday2()
+    Public Sub AddFutureEvent()
         OpenConnection()
         Try
             objCommand = New OleDbCommand("AddMessage", objConnection)
@@ -428,7 +429,7 @@ Partial Public Class Form1
             RichTextBox1.Text = String.Empty
             txtSubject.Text = String.Empty
             Button18.Enabled = False
-            GetDateX()
+            LoadTodaysMessages()
             LoadMessages()
 
         Catch ex As OleDb.OleDbException
@@ -445,7 +446,7 @@ Partial Public Class Form1
         txtID.Text = ""
     End Sub
 
-    Public Sub ADDToday()
+    Public Sub AddToday()
 
         OpenConnection()
         Try
@@ -470,7 +471,7 @@ Partial Public Class Form1
             RichTextBox1.Text = String.Empty
             txtSubject.Text = String.Empty
 
-            GetDateX()
+            LoadTodaysMessages()
             LoadMessages()
         Catch ex As OleDb.OleDbException
             MessageBox.Show(ex.Message)
@@ -486,7 +487,7 @@ Partial Public Class Form1
             MessageBox.Show("Error Has OccurredError")
             Exit Sub
         End If
-        ADDToday()
+        AddToday()
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
@@ -516,7 +517,7 @@ Partial Public Class Form1
         End Try
 
     End Sub
-    Public Sub CreateFile()
+    Public Sub CreateMessageDoc()
 
         Dim file As System.IO.StreamWriter
         ' A relative path, resolved against the current directory. An existing file is
@@ -530,7 +531,7 @@ Partial Public Class Form1
         ShellandWait("Message.doc")
 
     End Sub
-    Public Sub CreateFile2()
+    Public Sub CreateLetterDoc()
 
         Dim file As System.IO.StreamWriter
         file = New System.IO.StreamWriter("WebLetter.doc")
@@ -553,7 +554,7 @@ Partial Public Class Form1
         vox.Speak(RichTextBox1.Text)
 
     End Sub
-    Public Sub EditTable2()
+    Public Sub EditToday()
 
         OpenConnection()
         Try

@@ -145,29 +145,30 @@ Partial Public Class Form1
     Private Sub ViewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewToolStripMenuItem.Click
         On Error Resume Next
 
-        DataPoint()
+        ListContacts()
         People.LoadData()
         People.Show()
         Timer3.Enabled = True
 
     End Sub
 
-    Public Sub FindComputer()
+    Public Sub FindLastname()
         DataGridView1.ClearSelection()
         DataGridView1.DataSource = Program.StoreDB.GetLastname()
 
     End Sub
 
     ''' <summary>
-    ''' An empty name is rejected before PCName is set, so the search never runs on a blank value.
+    ''' An empty name is rejected before SearchValue is set, so the search never runs on a blank
+    ''' value.
     ''' </summary>
     Private Sub Button47_Click(sender As Object, e As EventArgs) Handles Button47.Click
         If txtFindLast.Text = "" Then
             MessageBox.Show("Enter a Computer Name to Search For")
             Exit Sub
         End If
-        Program.StoreDB.PCName = txtFindLast.Text
-        FindComputer()
+        Program.StoreDB.SearchValue = txtFindLast.Text
+        FindLastname()
     End Sub
 
     ''' <summary>
@@ -192,7 +193,7 @@ Partial Public Class Form1
 
     Private Sub InsertLogoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InsertLogoToolStripMenuItem.Click
 
-        LoadPic2()
+        InsertLogo()
     End Sub
 
     ''' <summary>
@@ -214,7 +215,7 @@ Partial Public Class Form1
     ''' earlier copy, then runs it and waits. Windows file names ignore case, so "Killword.vbs"
     ''' names the same file.
     ''' </summary>
-    Public Sub cREATEvbs()
+    Public Sub CreateKillWordScript()
         On Error Resume Next
         Dim aText As String = rtbScript.Text
         Dim theWriter As New System.IO.StreamWriter("KillWord.vbs")
@@ -289,7 +290,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KillWordToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        cREATEvbs()
+        CreateKillWordScript()
     End Sub
 
     Private Sub NotepadexeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NotepadexeToolStripMenuItem.Click
@@ -591,18 +592,18 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ExportToExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportToExcelToolStripMenuItem.Click
-        ExcelExport2.Main()
+        ContactsExcelExport.Main()
     End Sub
 
 
     ''' <summary>
-    ''' PCName is set before LoadDataFilter runs.
+    ''' SearchValue is set before LoadDataFilter runs.
     ''' </summary>
     Private Sub ToolStripButton5_Click1(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
-        PCName = cmbBrowser.Text
+        SearchValue = cmbBrowser.Text
         LoadDataFilter()
         People.Show()
-        People.dATABINDf()
+        People.DataBindEmail()
     End Sub
 
     Private Sub SelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectToolStripMenuItem.Click
@@ -623,7 +624,7 @@ Partial Public Class Form1
             ' The cell text is converted to Integer, so a non-numeric first cell fails here.
             People.txtIDD.Text = id
             People.Show()
-            People.Databindid()
+            People.DataBindID()
             Timer6.Enabled = False
 
         Else

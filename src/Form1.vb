@@ -85,7 +85,7 @@ Partial Public Class Form1
     Dim objCorrectionsCollection As Microsoft.Office.Interop.Word.SpellingSuggestions
     Dim objSpellCollection As Microsoft.Office.Interop.Word.ProofreadingErrors
 
-    Private PCName As String
+    Private SearchValue As String
     Dim myNetworkStream As NetworkStream
 
     'Delete checkbox variable

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Schedules an event on a later day: Save hands the fields to Form1.ADDToday2, which stores them
-''' with the AddMessage query.
+''' Schedules an event on a later day: Save hands the fields to Form1.AddFutureEvent, which stores
+''' them with the AddMessage query.
 ''' </summary>
 Public Class Future
 
@@ -26,7 +26,7 @@ Public Class Future
             MessageBox.Show("Missing Text FieldsError")
             Exit Sub
         End If
-        Form1.ADDToday2()
+        Form1.AddFutureEvent()
         Me.Hide()
     End Sub
 

@@ -11,23 +11,23 @@ Public Class People
     ''' Every contact (the SelectAllPeople query), navigable with BindingNavigator1.
     ''' </summary>
     Public Sub LoadData()
-        ShowFound(AddressOf Program.StoreDB.GetMessages)
+        ShowFound(AddressOf Program.StoreDB.GetPeople)
     End Sub
 
     ''' <summary>
     ''' The contact whose ID the caller put in txtIDD (the ID query).
     ''' </summary>
-    Public Sub Databindid()
-        Program.StoreDB.PCName = txtIDD.Text
+    Public Sub DataBindID()
+        Program.StoreDB.SearchValue = txtIDD.Text
         ShowFound(AddressOf Program.StoreDB.GetSelectID)
     End Sub
 
     ''' <summary>
     ''' The contact of the e-mail address chosen in Form1's cmbBrowser (the EmailX query).
     ''' </summary>
-    Public Sub dATABINDf()
-        Program.StoreDB.PCName = Form1.cmbBrowser.Text
-        ShowFound(AddressOf Program.StoreDB.GetEmailx)
+    Public Sub DataBindEmail()
+        Program.StoreDB.SearchValue = Form1.cmbBrowser.Text
+        ShowFound(AddressOf Program.StoreDB.GetEmailX)
     End Sub
 
     ''' <summary>Shows the contacts a StoreDB query finds, navigable; a failed query is reported.</summary>
@@ -114,8 +114,8 @@ Public Class People
         Finally
             objConnection.Close()
         End Try
-        Form1.Loadtree2()
-        Form1.DirectConnect()
+        Form1.LoadPeopleTree()
+        Form1.LoadContactsGrid()
         Form1.GetContacts()
         Me.Hide()
     End Sub
@@ -138,7 +138,7 @@ Public Class People
             Exit Sub
         End If
 
-        Program.StoreDB.PCName = email
+        Program.StoreDB.SearchValue = email
         ' GetEmailImage returns Nothing when the query fails.
         Dim images As DataTable = Program.StoreDB.GetEmailImage
         Dim picture As Image = Nothing

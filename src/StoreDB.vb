@@ -2,10 +2,10 @@ Imports System.Data.OleDb
 
 ''' <summary>
 ''' Runs saved queries in the Jet database and returns each result as a DataTable; the parameterized
-''' queries take their value from PCName.
+''' queries take their value from SearchValue.
 ''' </summary>
 Public Class StoreDB
-    Public m_PCName As String
+    Public m_SearchValue As String
     Public m_ID As Integer
 
     ''' <summary>
@@ -16,11 +16,11 @@ Public Class StoreDB
 
     Public Sub New()
 
-        m_PCName = PCName
+        m_SearchValue = SearchValue
 
     End Sub ' New
 
-    Public Function GetMessages() As DataTable
+    Public Function GetPeople() As DataTable
 
         ' Create the connection object
         Dim con As New OleDbConnection(connectionString)
@@ -41,21 +41,21 @@ Public Class StoreDB
         Return ds.Tables("People")
     End Function
 
-    Public Function GetClipboardE() As DataTable
+    Public Function GetClipEmail() As DataTable
 
         Dim con As New OleDbConnection(connectionString)
 
         ' Setup the command object
         Dim cmd As New OleDbCommand("ClipEmail", con)
-        ' The @ID parameter is typed Integer but receives PCName, so PCName must hold integer text
-        ' such as "42" or the query fails when it runs.
+        ' The @ID parameter is typed Integer but receives SearchValue, so SearchValue must hold
+        ' integer text such as "42" or the query fails when it runs.
         cmd.CommandType = CommandType.StoredProcedure
 
         ' Create the data adapter object
         Dim da As New OleDbDataAdapter(cmd)
 
         ' Create the command parameters to the customer ID
-        cmd.Parameters.Add("@ID", OleDbType.Integer, 32).Value = PCName
+        cmd.Parameters.Add("@ID", OleDbType.Integer, 32).Value = SearchValue
         ' Create and fill the dataset
         Dim ds As New DataSet
         da.Fill(ds, "People")
@@ -93,7 +93,7 @@ Public Class StoreDB
         Dim da As New OleDbDataAdapter(cmd)
 
         ' Create the command parameters to the last name
-        cmd.Parameters.Add("@Lastname", OleDbType.VarChar, 255).Value = PCName
+        cmd.Parameters.Add("@Lastname", OleDbType.VarChar, 255).Value = SearchValue
 
         Dim ds As New DataSet
         da.Fill(ds, "People")
@@ -113,7 +113,7 @@ Public Class StoreDB
         Dim da As New OleDbDataAdapter(cmd)
 
         ' Create the command parameters to the ID
-        cmd.Parameters.Add("@ID", OleDbType.VarChar, 255).Value = PCName
+        cmd.Parameters.Add("@ID", OleDbType.VarChar, 255).Value = SearchValue
         ' Create and fill the dataset
         Dim ds As New DataSet
         da.Fill(ds, "People")
@@ -140,7 +140,7 @@ Public Class StoreDB
 
     End Function
 
-    Public Function GetEmailx() As DataTable
+    Public Function GetEmailX() As DataTable
 
         OleDbConnection.ReleaseObjectPool()
         ' Create the connection object
@@ -150,7 +150,7 @@ Public Class StoreDB
         cmd.CommandType = CommandType.StoredProcedure
         ' OLE DB binds parameters by position, not by name, so the Add order must follow the order
         ' the saved query declares them.
-        cmd.Parameters.Add("@Email", OleDbType.VarChar, 255).Value = PCName
+        cmd.Parameters.Add("@Email", OleDbType.VarChar, 255).Value = SearchValue
 
         ' Create the data adapter object
         Dim da As New OleDbDataAdapter(cmd)
@@ -161,7 +161,7 @@ Public Class StoreDB
 
     End Function
 
-    Public Function GetHighP() As DataTable
+    Public Function GetHighPriority() As DataTable
 
         OleDbConnection.ReleaseObjectPool()
         ' Create the connection object
@@ -169,7 +169,7 @@ Public Class StoreDB
         ' Setup the command object
         Dim cmd As New OleDbCommand("High", con)
         cmd.CommandType = CommandType.StoredProcedure
-        ' This query always filters on the fixed value "High", never on PCName.
+        ' This query always filters on the fixed value "High", never on SearchValue.
         cmd.Parameters.Add("@Priority", OleDbType.VarChar, 255).Value = "High"
 
         ' Create the data adapter object
@@ -192,7 +192,7 @@ Public Class StoreDB
         ' Setup the command object
         Dim cmd As New OleDbCommand("GetImage", con)
         cmd.CommandType = CommandType.StoredProcedure
-        cmd.Parameters.Add("@Email", OleDbType.VarChar, 255).Value = PCName
+        cmd.Parameters.Add("@Email", OleDbType.VarChar, 255).Value = SearchValue
 
         cmd.Parameters.Add("@ID", OleDbType.Integer, 32)
         ' Create the data adapter object
@@ -248,7 +248,7 @@ Public Class StoreDB
 
         ' Create the data adapter object
         Dim da As New OleDbDataAdapter(cmd)
-        cmd.Parameters.Add("@Lastname", OleDbType.VarChar, 255).Value = PCName
+        cmd.Parameters.Add("@Lastname", OleDbType.VarChar, 255).Value = SearchValue
         ' Create and fill the dataset
         Dim ds As New DataSet
         da.Fill(ds, "Lastname")
@@ -303,15 +303,15 @@ Public Class StoreDB
 
 
     ''' <summary>
-    ''' PCName is the single input for the Lastname, ID, EmailX, ClipEmail and GetImage queries; set
-    ''' it before calling them.
+    ''' SearchValue is the single input for the Lastname, ID, EmailX, ClipEmail and GetImage
+    ''' queries; set it before calling them.
     ''' </summary>
-    Public Property PCName() As String
+    Public Property SearchValue() As String
         Get
-            Return m_PCName
+            Return m_SearchValue
         End Get
         Set(ByVal value As String)
-            m_PCName = value
+            m_SearchValue = value
         End Set
     End Property
 End Class

@@ -50,8 +50,8 @@ Partial Public Class edit
     End Sub
 
     Private Sub SaveAsMSWordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsMSWordToolStripMenuItem.Click
-        'call Form1.CreateFile
-        Form1.CreateFile()
+        'call Form1.CreateMessageDoc
+        Form1.CreateMessageDoc()
 
 
     End Sub

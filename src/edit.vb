@@ -15,7 +15,7 @@ Partial Public Class edit
     ''' Setting SelectedIndex fires cboProfiles_SelectedIndexChanged, which does nothing because
     ''' gstrProfile already matches, so the profile loads once, below.
     ''' </summary>
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         'Read Theme And Set
@@ -206,7 +206,7 @@ Partial Public Class edit
 #End Region
 
 #End Region
-    Private Sub Form3_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub edit_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         ' While the whole program ends, its owner is closing too and is not shown again.
         If e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
 

@@ -21,15 +21,15 @@ Public Class DatabaseTests
         AddContact("Ann", "Lee", "ann@example.com")
         AddContact("Bob", "Ames", "bob@example.com")
         Dim db As New StoreDB
-        db.PCName = "lee"
+        db.SearchValue = "lee"
         Assert.Equal("Ann", db.GetLastname().Rows(0)("Firstname"))
         Assert.Equal("Ann", db.GetLastname3().Rows(0)("Firstname"))
         Assert.Equal({"Ames", "Lee"}, db.GetLastnameX().Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Lastname"))))
-        db.PCName = "bob@example.com"
-        Dim bob As DataRow = db.GetEmailx().Rows(0)
-        db.PCName = CStr(bob("ID"))
+        db.SearchValue = "bob@example.com"
+        Dim bob As DataRow = db.GetEmailX().Rows(0)
+        db.SearchValue = CStr(bob("ID"))
         Assert.Equal("Ames", db.GetSelectID().Rows(0)("Lastname"))
-        Assert.Equal("bob@example.com", db.GetClipboardE().Rows(0)("Email"))
+        Assert.Equal("bob@example.com", db.GetClipEmail().Rows(0)("Email"))
     End Sub
 
     <Fact>
