@@ -3,21 +3,6 @@ Imports Microsoft.Office.Interop
 
 Module ContactsExcelExport
 
-    Private xlGeneral As Object
-    Private xlBottom As Object
-    Private Selection As Object
-    Private _rows As Object
-    Private xlAutomatic As Object
-
-    Private Property Rows(ByVal p1 As String) As Object
-        Get
-            Return _rows
-        End Get
-        Set(ByVal value As Object)
-            _rows = value
-        End Set
-    End Property
-
     ''' <summary>
     ''' Exports the People table as a contact list, with twelve headers in row 1 and one row per
     ''' contact below them.
@@ -99,12 +84,9 @@ Module ContactsExcelExport
         connection.Open()
         adapter.Fill(dataset, "People")
 
-        Dim dataset2 As New DataSet
-        adapter.Fill(dataset2, "People")
-
 
         connection.Close()
-        Return dataset2
+        Return dataset
     End Function
 
 End Module

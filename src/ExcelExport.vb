@@ -2,21 +2,6 @@ Imports Microsoft.Office.Interop
 
 
 Module ExcelExport
-    Private xlGeneral As Object
-    Private xlBottom As Object
-    Private Selection As Object
-    Private _rows As Object
-    Private xlAutomatic As Object
-
-    Private Property Rows(ByVal p1 As String) As Object
-        Get
-            Return _rows
-        End Get
-        Set(ByVal value As Object)
-            _rows = value
-        End Set
-    End Property
-
     ''' <summary>
     ''' Opens a new visible Excel workbook, writes six headers in row 1, then one row per record of
     ''' the Messages table.
@@ -86,12 +71,9 @@ Module ExcelExport
         connection.Open()
         adapter.Fill(dataset, "Messages")
 
-        Dim dataset2 As New DataSet
-        adapter.Fill(dataset2, "Messages")
-
 
         connection.Close()
-        Return dataset2
+        Return dataset
     End Function
 
 

@@ -176,13 +176,11 @@ Partial Public Class Form1
     End Sub
 
     Public Sub CreateJukeboxPage()
-        Dim pageText As String = Me.txtGlam.Text
-        Me.txtGlam.Text = pageText
         ' A relative path resolves against the current working directory, not the application
         ' folder. The file is created or overwritten each time, and OpenJukeboxPage opens it
         ' afterwards, so CreateJukeboxPage must run first.
         Dim s As New System.IO.StreamWriter("Jukebox.html")
-        s.Write(pageText)
+        s.Write(Me.txtGlam.Text)
         s.Close()
     End Sub
     Public Sub ShowJukebox()
@@ -287,7 +285,7 @@ Partial Public Class Form1
     Private Sub GmailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
         cmbSmtp.Text = "Gmail"
-        CType(tsCB, ToolStripControlHost).Text = "Gmail"
+        tsCB.Text = "Gmail"
         LoadData()
         Me.WebBrowser1.Navigate("http://www.gmail.com")
 
@@ -296,7 +294,7 @@ Partial Public Class Form1
     Private Sub YahooToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
         cmbSmtp.Text = "Yahoo Mail"
-        CType(tsCB, ToolStripControlHost).Text = "Yahoo Mail"
+        tsCB.Text = "Yahoo Mail"
         LoadData()
         Me.WebBrowser1.Navigate("https://login.yahoo.com/config/login_verify2?.intl=us&.src=ym")
 
@@ -305,7 +303,7 @@ Partial Public Class Form1
     Private Sub VerizonToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
         cmbSmtp.Text = "Verizon"
-        CType(tsCB, ToolStripControlHost).Text = "Verizon"
+        tsCB.Text = "Verizon"
         LoadData()
         Me.WebBrowser1.Navigate("http://www.verizon.net")
     End Sub
@@ -313,7 +311,7 @@ Partial Public Class Form1
     Private Sub HotMailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
         cmbSmtp.Text = "HotMail"
-        CType(tsCB, ToolStripControlHost).Text = "HotMail"
+        tsCB.Text = "HotMail"
         LoadData()
         Me.WebBrowser1.Navigate("http://www.hotmail.com")
     End Sub
@@ -324,9 +322,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim strpath As String = txtWebS.Text
         ' EscapeDataString keeps a & or # in the search text from cutting the q value short.
-        Me.WebBrowser1.Navigate("http://www.google.com/search?q=" & Uri.EscapeDataString(strpath))
+        Me.WebBrowser1.Navigate("http://www.google.com/search?q=" & Uri.EscapeDataString(txtWebS.Text))
         Me.WebBrowser1.Visible = True
         Me.WebBrowser1.Show()
     End Sub
@@ -435,7 +432,6 @@ Partial Public Class Form1
     Public Sub Imageword()
         Dim imgfilename As String = System.IO.Path.Combine(Application.StartupPath, _
               "buildingLogo.bmp")
-        Dim vartype As DataFormats.Format = DataFormats.GetFormat(DataFormats.Bitmap)
         Dim myimage As Image = Image.FromFile(imgfilename)
         Clipboard.SetDataObject(myimage)
 

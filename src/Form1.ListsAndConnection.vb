@@ -4,30 +4,6 @@ Imports SpeechLib
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' The key is ignored. Every Lastname shares one stored value.
-    ''' </summary>
-    Private Property DataTable(ByVal Lastname As String) As Object
-        Get
-            Return _dataTable
-        End Get
-        Set(ByVal value As Object)
-            _dataTable = value
-        End Set
-    End Property
-
-    ''' <summary>
-    ''' The argument is ignored. Every index reads and writes the same single field.
-    ''' </summary>
-    Private Property row(p1 As Object) As Object
-        Get
-            Return _row
-        End Get
-        Set(value As Object)
-            _row = value
-        End Set
-    End Property
-
     Private Sub LVmessages_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles lvMessages.ColumnClick
         Dim clickedCol As ColumnHeader = Me.lvMessages.Columns(e.Column)
 

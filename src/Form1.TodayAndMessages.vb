@@ -59,10 +59,8 @@ Partial Public Class Form1
     Private Sub ReadMessage()
         ' SAPI accepts rates from -10 to 10.
         Vox.Rate = RateOfSpeech
-        Dim TextX As String
-        TextX = rtbBody.Text.ToString
         ' The async flag returns at once and speech continues in the background.
-        Vox.Speak(TextX, SpeechVoiceSpeakFlags.SVSFlagsAsync)
+        Vox.Speak(rtbBody.Text, SpeechVoiceSpeakFlags.SVSFlagsAsync)
     End Sub
 
     Private Sub tbarRateOfSpeech_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbarRateOfSpeech.Scroll
@@ -332,9 +330,7 @@ Partial Public Class Form1
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
 
         Vox.Rate = tbarRateOfSpeech.Value
-        Dim TextX As String
-        TextX = rtbBody.Text.ToString
-        Vox.Speak(TextX, SpeechVoiceSpeakFlags.SVSFlagsAsync)
+        Vox.Speak(rtbBody.Text, SpeechVoiceSpeakFlags.SVSFlagsAsync)
         Vox.Voice = Vox.GetVoices("", "").Item(cboVoxOptions.SelectedIndex)
     End Sub
 
@@ -523,10 +519,7 @@ Partial Public Class Form1
         ' A relative path, resolved against the current directory. An existing file is
         ' overwritten, and the text is written as plain text despite the .doc extension.
         file = New System.IO.StreamWriter("Message.doc")
-        Dim line As String
-
-        line = edit.txtMessage.Text
-        file.Write(line)
+        file.Write(edit.txtMessage.Text)
         file.Close()
         ShellandWait("Message.doc")
 
@@ -535,10 +528,7 @@ Partial Public Class Form1
 
         Dim file As System.IO.StreamWriter
         file = New System.IO.StreamWriter("WebLetter.doc")
-        Dim line As String
-
-        line = rtbBody.Text
-        file.Write(line)
+        file.Write(rtbBody.Text)
         file.Close()
         ShellandWait("WebLetter.doc")
 

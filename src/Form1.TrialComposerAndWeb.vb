@@ -446,10 +446,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripButton1_Click_1(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
-        Dim [aS] As String = txtWebS.Text
         ' EscapeDataString keeps spaces and ampersands from breaking the query. For example, "a&b
         ' c" becomes "a%26b%20c".
-        WebBrowser1.Navigate("http://www.google.com/search?q=" & Uri.EscapeDataString([aS]))
+        WebBrowser1.Navigate("http://www.google.com/search?q=" & Uri.EscapeDataString(txtWebS.Text))
         WebBrowser1.Visible = True
         WebBrowser1.Show()
     End Sub

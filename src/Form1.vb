@@ -133,10 +133,5 @@ Partial Public Class Form1
     ''' rows.
     ''' </summary>
     Dim objDataSet As DataSet 'for the dataset to hold the table
-    ''' <summary>
-    ''' Because both are declared As Object, member access on them is late bound. A misspelled
-    ''' member or a wrong type shows up only at run time.
-    ''' </summary>
-    Dim _dataTable, _row As Object 'for the table and row selected
 #End Region
 End Class

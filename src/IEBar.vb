@@ -7,17 +7,17 @@ Public Class IEBar
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
         Form1.WebBrowser1.Navigate("HTTP://" + ComboBox1.Text)
-        ' Main appends to ListBox1, so the list must be cleared first.
-        Clearall()
-        Main()
+        ' LookUpHost appends to ListBox1, so the list must be cleared first.
+        ClearAll()
+        LookUpHost()
     End Sub
 
-    Sub Clearall()
+    Sub ClearAll()
         ListBox1.Items.Clear()
         txtIP.Text = ""
         Label3.Text = ""
     End Sub
-    Sub Main()
+    Sub LookUpHost()
 
         Try
             Dim myInfo As System.Net.IPHostEntry = Dns.GetHostEntry(ComboBox1.Text)
@@ -38,8 +38,6 @@ Public Class IEBar
     End Sub
     Private Sub PingAttempt()
         On Error Resume Next
-        Dim sResponse As String
-        Dim strDefaultGatewayStatus As String = ""
 
         Dim sMyPing As Ping
         Dim mypingreply As PingReply
@@ -49,14 +47,13 @@ Public Class IEBar
         'Initialize Variables
         '============================================
         iTimeOut = 5000
-        sResponse = ""
 
 
         sMyPing = New Ping
         ' txtIP is empty when the lookup failed, so no ping is sent.
         If txtIP.Text = "" Then Exit Sub
         ' The timeout is in milliseconds, so 5000 means 5 seconds. Any status other than Success or
-        ' TimedOut leaves Label3 blank, as Clearall set it.
+        ' TimedOut leaves Label3 blank, as ClearAll set it.
         mypingreply = sMyPing.Send(txtIP.Text, iTimeOut)
         sMyPing.Dispose()
 
@@ -80,7 +77,7 @@ Public Class IEBar
         txtIP.Text = ListBox1.SelectedItem
     End Sub
 
-    Public Sub resolveFQDN()
+    Public Sub ResolveFQDN()
         Dim addr1 As IPAddress = IPAddress.Parse(txtIP.Text)
         Try
             Dim hostName As String = ComboBox1.Text
@@ -93,7 +90,7 @@ Public Class IEBar
         End Try
     End Sub
 
-    Sub Main2()
+    Sub LookUpHostName()
         On Error Resume Next
         ' Given an address string, GetHostEntry does a reverse lookup. On failure txtIP keeps the
         ' address.
@@ -102,6 +99,6 @@ Public Class IEBar
 
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Call Main2()
+        Call LookUpHostName()
     End Sub
 End Class

@@ -9,21 +9,3 @@ Public Class Program
 
 
 End Class
-
-
-Friend Class rdr
-   ''' <summary>
-   ''' p1 is ignored, so every key reads and writes this one shared value.
-   ''' </summary>
-   Public Shared Property Item(ByVal p1 As String) As Object
-      Get
-         Return _item
-      End Get
-      Set(ByVal value As Object)
-         _item = value
-      End Set
-   End Property
-
-   Private Shared _item As Object
-
-End Class

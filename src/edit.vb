@@ -73,8 +73,8 @@ Partial Public Class edit
         ' Skipped when the text already names the current profile, so reselecting it does not
         ' reload.
         If gstrProfile <> cboProfiles.Text Then
-            If (cboProfiles.Text.ToString <> String.Empty) Then
-                gstrProfile = CType(cboProfiles.Text.ToString, String)
+            If cboProfiles.Text <> String.Empty Then
+                gstrProfile = cboProfiles.Text
                 LoadProfile()
                 Me.fgList.VertScrollBar.Value = pos
             End If
