@@ -164,7 +164,7 @@ Partial Class Form1
         Me.InsertLogoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SelectFontToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClearDocToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.LaodFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton8 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.LeftAlignToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -1929,7 +1929,7 @@ Partial Class Form1
         '
         'ToolStripDropDownButton7
         '
-        Me.ToolStripDropDownButton7.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InsertLogoToolStripMenuItem, Me.SelectFontToolStripMenuItem, Me.ClearDocToolStripMenuItem, Me.LaodFileToolStripMenuItem, Me.SaveAsToolStripMenuItem})
+        Me.ToolStripDropDownButton7.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InsertLogoToolStripMenuItem, Me.SelectFontToolStripMenuItem, Me.ClearDocToolStripMenuItem, Me.LoadFileToolStripMenuItem, Me.SaveAsToolStripMenuItem})
         Me.ToolStripDropDownButton7.Font = New System.Drawing.Font("Palatino Linotype", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ToolStripDropDownButton7.Image = CType(resources.GetObject("ToolStripDropDownButton7.Image"), System.Drawing.Image)
         Me.ToolStripDropDownButton7.ImageTransparentColor = System.Drawing.Color.Magenta
@@ -1958,12 +1958,12 @@ Partial Class Form1
         Me.ClearDocToolStripMenuItem.Size = New System.Drawing.Size(165, 26)
         Me.ClearDocToolStripMenuItem.Text = "Clear Doc"
         '
-        'LaodFileToolStripMenuItem
+        'LoadFileToolStripMenuItem
         '
-        Me.LaodFileToolStripMenuItem.Image = CType(resources.GetObject("LaodFileToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.LaodFileToolStripMenuItem.Name = "LaodFileToolStripMenuItem"
-        Me.LaodFileToolStripMenuItem.Size = New System.Drawing.Size(165, 26)
-        Me.LaodFileToolStripMenuItem.Text = "Load File"
+        Me.LoadFileToolStripMenuItem.Image = CType(resources.GetObject("LoadFileToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.LoadFileToolStripMenuItem.Name = "LoadFileToolStripMenuItem"
+        Me.LoadFileToolStripMenuItem.Size = New System.Drawing.Size(165, 26)
+        Me.LoadFileToolStripMenuItem.Text = "Load File"
         '
         'SaveAsToolStripMenuItem
         '

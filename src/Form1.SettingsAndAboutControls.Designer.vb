@@ -94,7 +94,7 @@ Partial Class Form1
     Friend WithEvents InsertLogoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SelectFontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClearDocToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents LaodFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripDropDownButton8 As System.Windows.Forms.ToolStripDropDownButton
 End Class

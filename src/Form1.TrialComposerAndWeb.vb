@@ -232,7 +232,7 @@ Partial Public Class Form1
     ''' The editor is cleared before the dialog opens. If the dialog is cancelled, FileName is
     ''' empty, opening the stream fails, the error is skipped, and the editor stays empty.
     ''' </summary>
-    Private Sub LaodFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LaodFileToolStripMenuItem.Click
+    Private Sub LoadFileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadFileToolStripMenuItem.Click
         On Error Resume Next
         rtbBody.Text = ""
         OpenFileDialog1.Filter = "Rich Text Files (*.rtf)|*.rtf|MS WORD DOC (*.doc)|*.doc|All Files (*.*) | *.*"

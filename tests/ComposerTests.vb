@@ -172,10 +172,10 @@ Public Class ComposerTests
             ' The RTF ends with a paragraph mark.
             Assert.Equal("Dear Bob, see you at noon." & vbLf, saved.Text)
         End Using
-        ChooseFile(Main.OpenFileDialog1, Path.GetFullPath("letter.rtf"), Sub() Main.LaodFileToolStripMenuItem.PerformClick())
+        ChooseFile(Main.OpenFileDialog1, Path.GetFullPath("letter.rtf"), Sub() Main.LoadFileToolStripMenuItem.PerformClick())
         Assert.Equal("Dear Bob, see you at noon." & vbLf, Main.rtbBody.Text)
         File.WriteAllText("plain.txt", "Dear Ann, thanks.")
-        ChooseFile(Main.OpenFileDialog1, Path.GetFullPath("plain.txt"), Sub() Main.LaodFileToolStripMenuItem.PerformClick())
+        ChooseFile(Main.OpenFileDialog1, Path.GetFullPath("plain.txt"), Sub() Main.LoadFileToolStripMenuItem.PerformClick())
         Assert.Equal("Dear Ann, thanks.", Main.rtbBody.Text)
     End Sub
 
